@@ -1,0 +1,63 @@
+Partial Class frmSectionsConfig
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents __tabIO_3_TabPage1 As System.Windows.Forms.TabPage
+	Public WithEvents _cmdShowDOutParam_3 As System.Windows.Forms.Button
+	Public WithEvents _chkDOUT_4_0 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_4 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_7 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_8 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_9 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_10 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_11 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_12 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_13 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_14 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkDOUT_4_15 As System.Windows.Forms.CheckBox
+	Public WithEvents _fraDOutIOSelect_3 As System.Windows.Forms.GroupBox
+	Public WithEvents __tabIO_3_TabPage2 As System.Windows.Forms.TabPage
+	Public WithEvents _tabIO_3 As System.Windows.Forms.TabControl
+	Public WithEvents _chkPATH_4_15 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_14 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_13 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_12 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_11 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_10 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_9 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_8 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_7 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_6 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_5 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_4 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_3 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_2 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_1 As System.Windows.Forms.CheckBox
+	Public WithEvents _chkPATH_4_0 As System.Windows.Forms.CheckBox
+	Public WithEvents _cmdShowPathParam_3 As System.Windows.Forms.Button
+	Public WithEvents _fraPathSelect_3 As System.Windows.Forms.GroupBox
+	Public WithEvents _tabSwitchSections_TabPage3 As System.Windows.Forms.TabPage
+	Public WithEvents tabSwitchSections As System.Windows.Forms.TabControl
+	Public WithEvents chkAOUT_1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkAOUT_2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkAOUT_3 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkAOUT_4 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkDOUT_1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkDOUT_2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkDOUT_3 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkDOUT_4 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkINP_1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkINP_2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkINP_3 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkINP_4 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkIndividualCurve As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkManningENABLED As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkPATHSUBSTITUTION As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkPATH_1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents chkPATH_2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+#End Region
+End Class

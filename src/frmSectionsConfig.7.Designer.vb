@@ -1,0 +1,59 @@
+Partial Class frmSectionsConfig
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents chkPATH_3 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkPATH_4 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents chkSPLINE_CORR As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents cmdDefineElevations As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdSetCurveValues As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdSetManningValues As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdShowAOutParam As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdShowDOutParam As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdShowInpParam As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdShowPathParam As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents fraAOutIOSelect As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraBasicParameters As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraBasicSettings As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraDOutIOSelect As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraGeometry As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraInpIOSelect As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraManning As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraMedium As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraPathSelect As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents fraSignalPlausibility As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents lblBURNOUT As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblDIAMETER As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblDampTYP As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblDamp_TIME As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblGeometryTYP As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblLOWFLOWCUTOFF As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblLOWLEVELCUTOFF As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblMEANSECTION_KR As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblMEANSECTION_KS As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblMIDSECTION_KR As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblMIN_GOOD_PATH As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblManningH_MAX As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblMediumTYP As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblPATHSUBSTITUTION As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblPIPE_SWITCH_OFF As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblP_SENSOR As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSPLINE_CORR As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSPLINE_KR As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSQMIN As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSectionMETHODE As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSectionTYP As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSectionVISC As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSectionVSL As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblTEMP_OFFSET As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblVF_MAX As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblVF_MIN As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblVSL_MAX As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblVSL_MIN As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents tabIO As Microsoft.VisualBasic.Compatibility.VB6.TabControlArray
+    Public WithEvents txtBURNOUT As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtDIAMETER As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtDamp_TIME As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtLOWFLOWCUTOFF As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtLOWLEVELCUTOFF As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
+End Class
