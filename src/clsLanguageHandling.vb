@@ -23,7 +23,7 @@ Friend Class clsLanguageHandling
         ''' Changing either width changes the record length used in FileOpen.
         ''' </summary>
         Dim IndexMsg As Integer
-        <VBFixedString(200), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=200)> Dim TextMsg As String
+        <VBFixedString(200)> Dim TextMsg As String
     End Structure
 
     ''' <summary>

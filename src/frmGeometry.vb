@@ -23,6 +23,10 @@ Friend Class frmGeometry
     ''' List index of the point whose values are shown in the text boxes.
     ''' </summary>
     Private vrmLastClick As Short
+    ''' <summary>
+    ''' Number of level/width points the dialog holds.
+    ''' </summary>
+    Private Const NumOfElevEntries As Short = cngMaxNumOfElevations
     '**** EVENTS *********************************
 	
     Private Sub sublChangeUI()

@@ -490,7 +490,7 @@ Partial Friend Class frmSectionsConfig
 		vrmChanged = True
 	End Sub
 
-	Private Sub cmbMediumTYP_Click(ByVal Index As Integer) Handles cmbMediumTYP1.SelectedIndexChanged, cmbMediumTYP2.SelectedIndexChanged, cmbMediumTYP3.SelectedIndexChanged, cmbMediumTYP4.SelectedIndexChanged
+	Private Sub cmbMediumTYP_Click(ByVal Index As Integer)
 		If vrmInit = False Then
 			vrgSections(Index).MEDIUM.TYP = cmbMediumTYP1.SelectedIndex()
 

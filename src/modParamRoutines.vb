@@ -22,6 +22,12 @@ Partial Module modParamRoutines
     Private vrmNoOut As Short
     Private vrmGeoCount As Short            'counts the GEOMETRIES in the paramfile
 
+    ''' <summary>
+    ''' Record length of one section in defaultsection.cfg. Len() of the structure counts its
+    ''' arrays as references only, while FilePut writes them whole (about 8,730 bytes).
+    ''' </summary>
+    Private Const cnmSectionRecordLen As Short = 9000
+
     Private vrmErrInfo As String                'Variable for error messages
     Private vrmErrOccur As Boolean
 
@@ -36,9 +42,9 @@ Partial Module modParamRoutines
         Dim vrlI As Short
         Dim vrlFileNum As Short
         vrlFileNum = CShort(FreeFile())
-        ' The record length is the size of one section structure. Record n holds section n - 1, so
-        ' the file always holds four records, and loading must use the same length.
-        FileOpen(vrlFileNum, vrlFileName, OpenMode.Random, , , Len(vrgCurSections(0)))
+        ' Record n holds section n - 1, so the file always holds four records, and loading must
+        ' use the same length.
+        FileOpen(vrlFileNum, vrlFileName, OpenMode.Random, , , cnmSectionRecordLen)
         For vrlI = 1 To 4
             If Not vrlAsDefault Then
                 FilePut(vrlFileNum, vrgCurSections(vrlI - 1), CInt(vrlI))
@@ -58,7 +64,7 @@ Partial Module modParamRoutines
         Dim vrlFileNum As Short
         vrlFileNum = CShort(FreeFile())
         On Error GoTo ErrorHandler
-        FileOpen(vrlFileNum, vrlFileName, OpenMode.Random, , , Len(vrgCurSections(0)))
+        FileOpen(vrlFileNum, vrlFileName, OpenMode.Random, , , cnmSectionRecordLen)
         For vrlI = 1 To 4
             FileGet(vrlFileNum, vrgCurSections(vrlI - 1), CInt(vrlI))
         Next vrlI
@@ -85,6 +91,31 @@ ErrorHandler:
         End Select
         On Error GoTo 0
         fncgLoadParamAsVariables = False
+    End Function
+    '==================================================================
+
+
+    '==================================================================
+    'Loads the default sections from sys\defaultsection.cfg. With vrgInitUnit set, the unit is
+    'reset too: no unit name, one section, a path card and an IO card; else the unit and its
+    'number of sections stay as they are.
+    '==================================================================
+    Public Function fncgLoadParamDefaults() As Boolean
+        Dim vrlNumOfSections As Short = vrgCurUnitConfig.NumOfSections
+        fncgLoadParamDefaults = fncgLoadParamAsVariables(fncgCheckBackSlash(My.Application.Info.DirectoryPath) & fncgCheckBackSlash(cngSysDir) & "defaultsection.cfg")
+        If vrgInitUnit Then
+            vrgCurUnitConfig.Initialize()
+            vrgCurUnitConfig.UnitName = ""
+            vrgCurUnitConfig.NumOfSections = 1
+            vrgCurUnitConfig.SlotIndex(0) = 1
+            vrgCurUnitConfig.SlotIndex(1) = 2
+            For vrlI As Short = 0 To cngNumOfSlots - 1
+                vrgCurUnitConfig.Slot(vrlI) = vrgAvailPCBs(vrgCurUnitConfig.SlotIndex(vrlI)).ModuleName
+                vrgCurUnitConfig.InUse(vrlI) = vrgCurUnitConfig.Slot(vrlI) <> cngNONEtype
+            Next vrlI
+        Else
+            vrgCurUnitConfig.NumOfSections = vrlNumOfSections
+        End If
     End Function
     '==================================================================
 
