@@ -125,7 +125,7 @@ ErrorHandler:
     '==================================================================
     Public Function fncgNumericInputHandle(ByRef vrlObject As Object, Optional ByRef vrlDecs As Short = 0, Optional ByRef vrlAllowNeg As Short = 0) As Boolean
         Dim vrlString1 As String
-        Dim vrlString2 As String
+        Dim vrlString2 As String = "" ' starts empty as in VB6: Nothing written to an empty box raises TextChanged again under Mono
         Dim vrlCur As Short
         Dim vrlCurT As Short
         Dim vrlPos As Short
