@@ -275,7 +275,7 @@ Partial Class frmSystemConfig
 		Me.noOfUltrasonicPath.Location = New System.Drawing.Point(306, 123)
 		Me.noOfUltrasonicPath.Name = "noOfUltrasonicPath"
 		Me.noOfUltrasonicPath.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.noOfUltrasonicPath.Size = New System.Drawing.Size(80, 21)
+		Me.noOfUltrasonicPath.Size = New System.Drawing.Size(80, 23)
 		Me.noOfUltrasonicPath.TabIndex = 40
 		Me.noOfUltrasonicPath.Text = "4"
 		Me.noOfUltrasonicPath.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -289,7 +289,7 @@ Partial Class frmSystemConfig
 		Me.Label4.Location = New System.Drawing.Point(17, 123)
 		Me.Label4.Name = "Label4"
 		Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Label4.Size = New System.Drawing.Size(233, 17)
+		Me.Label4.Size = New System.Drawing.Size(233, 23)
 		Me.Label4.TabIndex = 39
 		Me.Label4.Text = "Number of ultrasonic Path"
 		'
