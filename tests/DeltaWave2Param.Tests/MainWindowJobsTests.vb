@@ -42,6 +42,7 @@ Public Class MainWindowJobsTests
         Dim vrlForm As New frmAppSettings
         Try
             vrlForm.Show()
+            ' CheckState, as a click sets it: Mono's Checked setter raises no CheckStateChanged.
             vrlForm.chkAppCheckLimits.CheckState = CheckState.Unchecked
             vrlForm.cmdOK.PerformClick()
             vrgCheckLimits = 1
