@@ -18,12 +18,6 @@ Class OpenSaveDLG
     Private Const OFN_EXPLORER As Integer = &H80000
     Private Const OFN_ALLOWMULTISELECT As Short = &H200
 
-    ''' <summary>
-    ''' The ANSI entry points are used, so the strings in OPENFILENAME are passed as ANSI.
-    ''' </summary>
-    Private Declare Function GetOpenFileName Lib "comdlg32.dll" Alias "GetOpenFileNameA" (ByRef pOpenfilename As OPENFILENAME) As Integer
-    Private Declare Function GetSaveFileName Lib "comdlg32.dll" Alias "GetSaveFileNameA" (ByRef pOpenfilename As OPENFILENAME) As Integer
-    Private Declare Function GetShortPathName Lib "kernel32" Alias "GetShortPathNameA" (ByVal lpszLongPath As String, ByVal lpszShortPath As String, ByVal cchBuffer As Integer) As Integer
 
     ' **************************************************************************************************
     ' *                             Types and Enums
