@@ -23,10 +23,10 @@ Module modWaveFileHandling
     ''' 4+4+4+4+4+2+2+4+4+2+2 = 36 bytes.
     ''' </summary>
     Structure typWaveHeaderShort
-        <VBFixedString(4), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=4)> Public RiffIdent() As Char       '      = "RIFF"
+        <VBFixedString(4)> Public RiffIdent As String       '      = "RIFF"
         Public FileSize As Integer 'Filesize - 8
-        <VBFixedString(4), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=4)> Public WaveType() As Char 'WaveRIFF header, = "WAVE"
-        <VBFixedString(4), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=4)> Public FmtChunk() As Char '= "fmt "    '=format header- includes space after fmt
+        <VBFixedString(4)> Public WaveType As String 'WaveRIFF header, = "WAVE"
+        <VBFixedString(4)> Public FmtChunk As String '= "fmt "    '=format header- includes space after fmt
         Public FmtSize As Integer '= format size 16, 18, 40, 48
         Public FmtFormat As Short   'usually PCM 1 = Pulse Code Modulation
         Public FmtChannels As Short 'number of channels, 1 = mono, 2 = stereo
@@ -118,7 +118,8 @@ Module modWaveFileHandling
         PrintLine(vrlFileZahl, "Time;Ch1;Ch2")
         Do
             'vrgSample in Time across
-            FileGet(vrlFileSamples, vrgSample, vrlPosOfBlock)
+            FileGet(vrlFileSamples, vrgSample.Channel_1, vrlPosOfBlock)
+            FileGet(vrlFileSamples, vrgSample.Channel_2)
 
             ' EOF is tested after the read, so a read past the end of the data is not stored.
             If Not EOF(vrlFileSamples) Then
