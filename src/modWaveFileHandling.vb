@@ -121,8 +121,9 @@ Module modWaveFileHandling
             FileGet(vrlFileSamples, vrgSample.Channel_1, vrlPosOfBlock)
             FileGet(vrlFileSamples, vrgSample.Channel_2)
 
-            ' EOF is tested after the read, so a read past the end of the data is not stored.
-            If Not EOF(vrlFileSamples) Then
+            ' EOF is already True once the last frame is read, so a frame is stored when it lies
+            ' wholly within the file; a read past the end is not stored.
+            If vrlPosOfBlock + vrgWaveDataInfo.BlockSize - 1 <= LOF(vrlFileSamples) Then
                 ' Time is added before the row is written, so the first row shows one sample
                 ' period rather than zero.
                 vrlTime = vrlTime + (vrgWaveDataInfo.SecondsPerSample * cngMicroFactor)

@@ -1,0 +1,44 @@
+''' <summary>Statistics form: trend browsing and wave data export, as its buttons run them.</summary>
+Public Class StatisticsTests
+
+    ' Once the file dialog is open, types vrlPath into it and presses its Open button.
+    Private Sub sublChooseInDialog(ByVal vrlPath As String)
+        Dim vrlTimer As New Timer With {.Interval = 500}
+        AddHandler vrlTimer.Tick, Sub()
+                                      For Each vrlForm As Form In Application.OpenForms
+                                          If vrlForm.AcceptButton IsNot Nothing Then
+                                              vrlTimer.Stop()
+                                              For Each vrlControl As Control In vrlForm.Controls
+                                                  If TypeOf vrlControl Is ComboBox AndAlso CType(vrlControl, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then vrlControl.Text = vrlPath
+                                              Next
+                                              vrlForm.AcceptButton.PerformClick()
+                                              Exit For
+                                          End If
+                                      Next
+                                  End Sub
+        vrlTimer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub WaveFileGivesItsFramesInSamplesCsv()
+        Dim vrlWave As String = Path.Combine(Path.GetTempPath(), "issue7-test.wav")
+        Dim vrlFrames As Short(,) = {{1, -2}, {300, -400}, {32767, -32768}}
+        Using vrlWriter As New BinaryWriter(File.Create(vrlWave))
+            vrlWriter.Write("RIFF".ToCharArray()) : vrlWriter.Write(36 + 12)
+            vrlWriter.Write("WAVEfmt ".ToCharArray()) : vrlWriter.Write(16)
+            vrlWriter.Write(1S) : vrlWriter.Write(2S) : vrlWriter.Write(1000) : vrlWriter.Write(4000)
+            vrlWriter.Write(4S) : vrlWriter.Write(16S)
+            vrlWriter.Write("data".ToCharArray()) : vrlWriter.Write(12)
+            For vrlIndex As Integer = 0 To 2
+                vrlWriter.Write(vrlFrames(vrlIndex, 0)) : vrlWriter.Write(vrlFrames(vrlIndex, 1))
+            Next
+        End Using
+        Using vrlForm As New frmStatMainForm
+            vrlForm.Show()
+            sublChooseInDialog(vrlWave)
+            vrlForm.cmdShowWaveData.PerformClick()
+        End Using
+        Dim vrlLines() As String = File.ReadAllLines(Path.Combine(Path.GetDirectoryName(GetType(frmStatMainForm).Assembly.Location), "samples.csv"))
+        Assert.Equal({"Time;Ch1;Ch2", "1000;1;-2", "2000;300;-400", "3000;32767;-32768"}, vrlLines)
+    End Sub
+End Class
