@@ -64,6 +64,7 @@ Partial Class frmSystemConfig
 	Public WithEvents mnuConfigSection As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents mnuConfigMain As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents mnuAppSettings As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents mnuStatistic As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents mnuLanguageMain As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents mnuOptionsMain As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
@@ -135,6 +136,7 @@ Partial Class frmSystemConfig
 		Me.mnuConfigSection = New System.Windows.Forms.ToolStripMenuItem()
 		Me.mnuOptionsMain = New System.Windows.Forms.ToolStripMenuItem()
 		Me.mnuAppSettings = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuStatistic = New System.Windows.Forms.ToolStripMenuItem()
 		Me.mnuLanguageMain = New System.Windows.Forms.ToolStripMenuItem()
 		Me._mnuLanguage_0 = New System.Windows.Forms.ToolStripSeparator()
 		Me._mnuLanguage_1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -897,7 +899,7 @@ Partial Class frmSystemConfig
 		'
 		'mnuOptionsMain
 		'
-		Me.mnuOptionsMain.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuAppSettings, Me.mnuLanguageMain})
+		Me.mnuOptionsMain.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuAppSettings, Me.mnuLanguageMain, Me.mnuStatistic})
 		Me.mnuOptionsMain.Name = "mnuOptionsMain"
 		Me.mnuOptionsMain.Size = New System.Drawing.Size(83, 24)
 		Me.mnuOptionsMain.Text = "Optionen"
@@ -914,6 +916,12 @@ Partial Class frmSystemConfig
 		Me.mnuLanguageMain.Name = "mnuLanguageMain"
 		Me.mnuLanguageMain.Size = New System.Drawing.Size(236, 24)
 		Me.mnuLanguageMain.Text = "Sprache"
+		'
+		'mnuStatistic
+		'
+		Me.mnuStatistic.Name = "mnuStatistic"
+		Me.mnuStatistic.Size = New System.Drawing.Size(236, 24)
+		Me.mnuStatistic.Text = "Statistik"
 		'
 		'_mnuLanguage_0
 		'

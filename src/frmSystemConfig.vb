@@ -791,7 +791,7 @@ Friend Class frmSystemConfig
         End With
     End Sub
 
-    Public Sub mnuStatistic_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+    Public Sub mnuStatistic_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles mnuStatistic.Click
 
 
         Call frmStatMainForm.ShowDialog()

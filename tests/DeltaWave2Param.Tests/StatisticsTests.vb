@@ -20,6 +20,23 @@ Public Class StatisticsTests
     End Sub
 
     <Fact>
+    Public Sub TrendFileLinesAndFieldsGoToDebugOutput()
+        Dim vrlTrend As String = Path.Combine(Path.GetTempPath(), "issue7-test.trend")
+        File.WriteAllText(vrlTrend, "t1;4.5;" & vbCrLf & "t2;5.5;")
+        Dim vrlOutput As New StringWriter
+        Dim vrlListener As New TextWriterTraceListener(vrlOutput)
+        Trace.Listeners.Add(vrlListener)
+        Using vrlForm As New frmStatMainForm
+            vrlForm.Show()
+            sublChooseInDialog(vrlTrend)
+            vrlForm.cmdBrowseData.PerformClick()
+        End Using
+        Trace.Listeners.Remove(vrlListener)
+        File.Delete(vrlTrend)
+        Assert.Contains(String.Join(Environment.NewLine, {"t1;4.5;", "t1", "4.5", "t2;5.5;", "t2", "5.5", vrlTrend}), vrlOutput.ToString())
+    End Sub
+
+    <Fact>
     Public Sub WaveFileGivesItsFramesInSamplesCsv()
         Dim vrlWave As String = Path.Combine(Path.GetTempPath(), "issue7-test.wav")
         Dim vrlFrames As Short(,) = {{1, -2}, {300, -400}, {32767, -32768}}
@@ -38,7 +55,10 @@ Public Class StatisticsTests
             sublChooseInDialog(vrlWave)
             vrlForm.cmdShowWaveData.PerformClick()
         End Using
-        Dim vrlLines() As String = File.ReadAllLines(Path.Combine(Path.GetDirectoryName(GetType(frmStatMainForm).Assembly.Location), "samples.csv"))
+        Dim vrlCsv As String = Path.Combine(Path.GetDirectoryName(GetType(frmStatMainForm).Assembly.Location), "samples.csv")
+        Dim vrlLines() As String = File.ReadAllLines(vrlCsv)
+        File.Delete(vrlCsv)
+        File.Delete(vrlWave)
         Assert.Equal({"Time;Ch1;Ch2", "1000;1;-2", "2000;300;-400", "3000;32767;-32768"}, vrlLines)
     End Sub
 End Class
