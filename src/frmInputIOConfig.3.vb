@@ -518,7 +518,7 @@ Partial Friend Class frmInputIOConfig
 		cmdSpeedSensorConf(14) = _cmdSpeedSensorConf_14
 		cmdSpeedSensorConf(15) = _cmdSpeedSensorConf_15
 		cmdSpeedSensorConf(16) = _cmdSpeedSensorConf_16
-		cmdSpeedSensorConf(17) = _cmdSpeedSensorConf_18
+		cmdSpeedSensorConf(17) = _cmdSpeedSensorConf_17
 		cmdSpeedSensorConf(18) = _cmdSpeedSensorConf_18
 		cmdSpeedSensorConf(19) = _cmdSpeedSensorConf_19
 		cmdSpeedSensorConf(20) = _cmdSpeedSensorConf_20
