@@ -157,7 +157,7 @@ Friend Class frmIndividualCurve
 		'Last change:   16.10.2003
 		'*****************************************************************************************
 		
-		Dim vrlError As Short
+		Dim vrlError As Short = -1
 
 		' Index + 1 holds the next lower level. With three rows, editing index 1 (L2) needs H(2)
 		' <= new value <= H(0); a value equal to a neighbour passes.

@@ -125,7 +125,7 @@ Partial Class frmSectionsConfig
 		Me.cmdOK.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cmdOK.ForeColor = System.Drawing.SystemColors.ControlText
 		Me.cmdOK.Image = CType(resources.GetObject("cmdOK.Image"), System.Drawing.Image)
-		Me.cmdOK.Location = New System.Drawing.Point(20, 496)
+		Me.cmdOK.Location = New System.Drawing.Point(20, 526)
 		Me.cmdOK.Name = "cmdOK"
 		Me.cmdOK.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cmdOK.Size = New System.Drawing.Size(220, 81)
@@ -142,7 +142,7 @@ Partial Class frmSectionsConfig
 		Me.cmdCancel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cmdCancel.ForeColor = System.Drawing.SystemColors.ControlText
 		Me.cmdCancel.Image = CType(resources.GetObject("cmdCancel.Image"), System.Drawing.Image)
-		Me.cmdCancel.Location = New System.Drawing.Point(736, 496)
+		Me.cmdCancel.Location = New System.Drawing.Point(736, 526)
 		Me.cmdCancel.Name = "cmdCancel"
 		Me.cmdCancel.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cmdCancel.Size = New System.Drawing.Size(220, 81)
@@ -193,7 +193,7 @@ Partial Class frmSectionsConfig
 		Me.chkChanged.Cursor = System.Windows.Forms.Cursors.Default
 		Me.chkChanged.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.chkChanged.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.chkChanged.Location = New System.Drawing.Point(473, 536)
+		Me.chkChanged.Location = New System.Drawing.Point(473, 566)
 		Me.chkChanged.Name = "chkChanged"
 		Me.chkChanged.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.chkChanged.Size = New System.Drawing.Size(65, 17)
@@ -210,7 +210,7 @@ Partial Class frmSectionsConfig
 		Me.tabSwitchSections.Controls.Add(Me._tabSwitchSections_TabPage3)
 		Me.tabSwitchSections.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.tabSwitchSections.ItemSize = New System.Drawing.Size(42, 18)
-		Me.tabSwitchSections.Location = New System.Drawing.Point(0, 0)
+		Me.tabSwitchSections.Location = New System.Drawing.Point(0, 30)
 		Me.tabSwitchSections.Name = "tabSwitchSections"
 		Me.tabSwitchSections.SelectedIndex = 0
 		Me.tabSwitchSections.Size = New System.Drawing.Size(1000, 490)
