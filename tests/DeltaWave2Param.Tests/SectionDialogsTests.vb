@@ -51,14 +51,8 @@ Public Class SectionDialogsTests
         Dim vrlGeneral As String = Path.Combine(vrmDir, "sys", "General.cfg")
         Dim vrlGeneralText As Byte() = File.ReadAllBytes(vrlGeneral)
         Dim vrlPar As String = Path.Combine(vrmDir, "issue5b.par")
-        Dim vrlMade As New System.Collections.Generic.List(Of String)
         Dim vrlMain As frmSystemConfig = Nothing
         Dim vrlSection As frmSectionsConfig = Nothing
-        ' The section combo lists, where this build does not ship them yet.
-        For Each vrlList As String In {"measuretype", "calculationtype", "damptype", "mediumtype", "geometrytype"}
-            Dim vrlFile As String = Path.Combine(vrmDir, "sys", "ENGLISH" & vrlList & ".cfg")
-            If Not File.Exists(vrlFile) Then File.WriteAllText(vrlFile, "A" & vbCrLf & "B" & vbCrLf & "C" & vbCrLf & "D") : vrlMade.Add(vrlFile)
-        Next
         Try
             vrgFSys = New Scripting.FileSystemObjectClass
             fncgLoadAppSettings()
@@ -95,9 +89,6 @@ Public Class SectionDialogsTests
             If vrlMain IsNot Nothing Then vrlMain.Dispose()
             File.WriteAllBytes(vrlGeneral, vrlGeneralText)
             File.Delete(vrlPar)
-            For Each vrlFile As String In vrlMade
-                File.Delete(vrlFile)
-            Next
         End Try
     End Function
 
