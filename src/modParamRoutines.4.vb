@@ -241,18 +241,19 @@ modParamRoutines_Error:
                 If UCase(vrlParamName) = "H_MAX" Then
                     vrgCurSections(vrgCurSection).MANNINGS.H_MAX = vrlParamValue
                 Else
-                    ' The point number comes from the last two characters. "H_07" gives 7 and is
-                    ' stored at index 6. "H_7" gives "_7", which Val reads as 0.
+                    ' The point number comes from the last two characters. As the writer puts the
+                    ' table out from the last index down, "H_01" of COUNT 3 is stored at index 2.
+                    ' "H_7" gives "_7", which Val reads as 0.
                     vrlFlowElev = CShort(Val(Right(vrlParamName, 2)))
                     ' Numbers of 0 or less are dropped without an entry in the error report.
                     If vrlFlowElev > 0 Then
-                        vrgCurSections(vrgCurSection).MANNINGS.FLOW_ELEVATIONS(vrlFlowElev - 1).H = vrlParamValue
+                        vrgCurSections(vrgCurSection).MANNINGS.FLOW_ELEVATIONS(vrgCurSections(vrgCurSection).MANNINGS.FLOW_ELEV_COUNT - vrlFlowElev).H = vrlParamValue
                     End If
                 End If
             Case "Q_"
                 vrlFlowElev = CShort(Val(Right(vrlParamName, 2)))                   'count identification
                 If vrlFlowElev > 0 Then                                             'valid count ?
-                    vrgCurSections(vrgCurSection).MANNINGS.FLOW_ELEVATIONS(vrlFlowElev - 1).Q = vrlParamValue
+                    vrgCurSections(vrgCurSection).MANNINGS.FLOW_ELEVATIONS(vrgCurSections(vrgCurSection).MANNINGS.FLOW_ELEV_COUNT - vrlFlowElev).Q = vrlParamValue
                 End If
             Case Else
                 vrmErrOccur = True
@@ -324,7 +325,7 @@ modParamRoutines_Error:
 
         Select Case UCase(vrlParamName)
             Case "WRITETRENDS"
-                vrgCurSections(vrgCurSection).WRITETRENDS = vrlParamValue
+                vrgCurSections(0).WRITETRENDS = vrlParamValue
             Case "FASTI2C"
                 ' These options are kept as the raw line, one per line, and the parsed value is
                 ' not used. A repeated option is appended again.
