@@ -701,6 +701,8 @@ Friend Class frmSystemConfig
                         vrmInit = False
 
                         Call sublCalcAndDispUnits()
+                        ' The writer takes the number of analog and digital outputs from the slots.
+                        Call fnclApplyParamChanges()
                         Call subgSaveAppSettings()
                         setHardwareAndMeterType()
                     End If
