@@ -263,7 +263,7 @@ Partial Module modParamRoutines
 					fnclAddAndPrint("PATH_" & vrlNumString & "_DISTANCE", Str(.PathDISTANCE))
 					fnclAddAndPrint("PATH_" & vrlNumString & "_ANGLE", Str(.PathANGLE))
 					fnclAddAndPrint("PATH_" & vrlNumString & "_DELAY_US", Str(.PathDELAY_US))
-					fnclAddAndPrint("PATH_" & vrlNumString & "_SIGNAL", .PathSIGNAL.ToString)
+					fnclAddAndPrint("PATH_" & vrlNumString & "_SIGNAL", .PathSIGNAL)
 					fnclAddAndPrint("PATH_" & vrlNumString & "_FREQUENCY", Str(.PathFREQUENCY))
 					fnclAddAndPrint("PATH_" & vrlNumString & "_FILTER_LOW", Str(.PathFILTER_LOW))
 					fnclAddAndPrint("PATH_" & vrlNumString & "_FILTER_HIGH", Str(.PathFILTER_HIGH))
