@@ -1,0 +1,101 @@
+''' <summary>File > Open, Save and Save As of parameter files, as the main window runs them.</summary>
+Public Class ParamFileTests
+    Implements IDisposable
+
+    Private ReadOnly vrmDir As String = Path.GetTempPath()
+    Private ReadOnly vrmGeneral As String = My.Application.Info.DirectoryPath & "/sys/General.cfg"
+    Private ReadOnly vrmGeneralText As String = File.ReadAllText(vrmGeneral)
+    Private ReadOnly vrmForm As frmSystemConfig
+
+    Public Sub New()
+        vrgFSys = New Scripting.FileSystemObjectClass
+        fncgLoadAppSettings() : subgInitTexts() : fngLoadAvailPCBs() : fncgLoadParamLimits()
+        vrmForm = New frmSystemConfig
+        vrmForm.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        vrmForm.Dispose()
+        File.WriteAllText(vrmGeneral, vrmGeneralText)
+    End Sub
+
+    ''' <summary>Answers the file dialog titled vrlTitle with vrlFileName, as a user would.</summary>
+    Private Shared Sub AnswerDialog(ByVal vrlTitle As String, ByVal vrlFileName As String)
+        Dim vrlTimer As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler vrlTimer.Tick,
+            Sub()
+                For Each vrlForm As Form In Application.OpenForms
+                    If vrlForm.Text = vrlTitle Then
+                        vrlTimer.Stop()
+                        For Each vrlBox In vrlForm.Controls.OfType(Of ComboBox)()
+                            If vrlBox.DropDownStyle = ComboBoxStyle.DropDown Then vrlBox.Text = vrlFileName
+                        Next
+                        vrlForm.AcceptButton.PerformClick()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        vrlTimer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub OpenLoadsTheChosenFile()
+        Dim vrlFile = vrmDir & "issue3open.par"
+        File.WriteAllText(vrlFile, "[CONFIGURATION]" & vbCrLf & "UNITNAME=METER7" & vbCrLf & "[SECTION_01]" & vbCrLf & "TYP=3" & vbCrLf &
+                          "[SECTION_02]" & vbCrLf & "TYP=1" & vbCrLf & "[HARDWARE]" & vbCrLf & "TYP=4")
+        AnswerDialog(fncgGetMes(78), vrlFile)
+        vrmForm.mnuParamFileOpen_Click(Nothing, EventArgs.Empty)
+        File.Delete(vrlFile)
+        Assert.Equal("METER7", vrmForm.txtUnitID.Text)
+        Assert.Equal(2, vrgCurUnitConfig.NumOfSections)
+        Assert.Equal(3, vrgCurSections(0).TYP)
+        Assert.Equal(4, vrgHardware.TYP)
+        Assert.EndsWith("issue3open.par", vrmForm.Text)
+        ' The slots PATH and IO give the outputs a save writes.
+        Assert.Equal(2, vrgNumOfAOUTsIO)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheCurrentFile()
+        vrgCurParamFile = vrmDir & "issue3save.par"
+        vrgNewFile = False
+        vrgCurUnitConfig.UnitName = "SAVED"
+        vrmForm.mnuParamFileSave_Click(Nothing, EventArgs.Empty)
+        Dim vrlText = File.ReadAllText(vrgCurParamFile)
+        File.Delete(vrgCurParamFile)
+        Assert.Contains("UNITNAME=SAVED", vrlText)
+        Assert.Contains(vrgCurParamFile, File.ReadAllText(vrmGeneral))
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsWritesUnderTheChosenNameWithPar()
+        AnswerDialog(fncgGetMes(80), vrmDir & "issue3saveas")
+        vrmForm.mnuParamFileSaveAs_Click(Nothing, EventArgs.Empty)
+        Dim vrlExists = File.Exists(vrmDir & "issue3saveas.par")
+        File.Delete(vrmDir & "issue3saveas.par")
+        Assert.True(vrlExists)
+        Assert.Equal(vrmDir & "issue3saveas.par", vrgCurParamFile)
+        Assert.Contains(vrgCurParamFile, File.ReadAllText(vrmGeneral))
+    End Sub
+
+    <Fact>
+    Public Sub SavedFileReadsBackTheSame()
+        Dim vrlFile = vrmDir & "issue3round.par"
+        vrgCurUnitConfig.NumOfSections = 2
+        vrgCurSections(0).WRITETRENDS = 1
+        With vrgCurSections(0).MANNINGS
+            .M_ENABLED = 2
+            .FLOW_ELEV_COUNT = 3
+            .FLOW_ELEVATIONS(0).H = 3 : .FLOW_ELEVATIONS(1).H = 2 : .FLOW_ELEVATIONS(2).H = 1
+        End With
+        fncgWriteParamFile(vrlFile)
+        vrgCurSections(0).WRITETRENDS = 0
+        vrgCurSections(0).MANNINGS.FLOW_ELEVATIONS(0).H = 0
+        fncgLoadParamFile(vrlFile)
+        File.Delete(vrlFile)
+        With vrgCurSections(0).MANNINGS
+            Assert.Equal({3.0, 2.0, 1.0}, { .FLOW_ELEVATIONS(0).H, .FLOW_ELEVATIONS(1).H, .FLOW_ELEVATIONS(2).H})
+        End With
+        Assert.Equal(1.0, vrgCurSections(0).WRITETRENDS)
+    End Sub
+End Class
