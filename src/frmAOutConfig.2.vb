@@ -62,8 +62,10 @@ Partial Friend Class frmAOutConfig
     End Sub
 
     ''' <summary>
-    ''' Copies all 16 outputs of the current section into the working buffer vrgAOUTPUTS. Edits
-    ''' only touch the buffer, so closing without OK leaves the section unchanged.
+    ''' Copies the in-use outputs of the current section, packed there from index 0, into the
+    ''' working buffer vrgAOUTPUTS, each at the slot of its number (AOutNum - 1) whose tab and
+    ''' controls show and edit it; the other slots are marked unused. Edits only touch the
+    ''' buffer, so closing without OK leaves the section unchanged.
     ''' </summary>
     Private Sub sublMoveVarToLocal()
         Dim vrlOUTPUTIndex As Short
@@ -72,15 +74,20 @@ Partial Friend Class frmAOutConfig
         vrmAOutCount = vrgSections(vrgCurSection).AOutCOUNT
 
         For vrlOUTPUTIndex = 0 To 15
+            vrgAOUTPUTS(vrlOUTPUTIndex).AOutInUse = 0
+        Next
+
+        For vrlOUTPUTIndex = 0 To 15
 
             With vrgSections(vrgCurSection).AOUTPUTS(vrlOUTPUTIndex)
 
-                vrgAOUTPUTS(vrlOUTPUTIndex).AOutERR = .AOutERR
-                vrgAOUTPUTS(vrlOUTPUTIndex).AOutInUse = .AOutInUse
-                vrgAOUTPUTS(vrlOUTPUTIndex).AOutMAX = .AOutMAX
-                vrgAOUTPUTS(vrlOUTPUTIndex).AOutMIN = .AOutMIN
-                vrgAOUTPUTS(vrlOUTPUTIndex).AOutNum = .AOutNum
-                vrgAOUTPUTS(vrlOUTPUTIndex).AOutTYP = .AOutTYP
+                If .AOutInUse <> 1 Then Continue For
+                vrgAOUTPUTS(.AOutNum - 1).AOutERR = .AOutERR
+                vrgAOUTPUTS(.AOutNum - 1).AOutInUse = .AOutInUse
+                vrgAOUTPUTS(.AOutNum - 1).AOutMAX = .AOutMAX
+                vrgAOUTPUTS(.AOutNum - 1).AOutMIN = .AOutMIN
+                vrgAOUTPUTS(.AOutNum - 1).AOutNum = .AOutNum
+                vrgAOUTPUTS(.AOutNum - 1).AOutTYP = .AOutTYP
 
             End With
 
@@ -89,16 +96,18 @@ Partial Friend Class frmAOutConfig
     End Sub
 
     ''' <summary>
-    ''' Writes the buffer back to the section, which only cmdOK does. It clears vrmChanged so
-    ''' the close that follows does not ask about unsaved changes.
+    ''' Writes the in-use outputs of the buffer back to the section, packed from index 0 in
+    ''' ascending output number as the section keeps them, which only cmdOK does. It clears
+    ''' vrmChanged so the close that follows does not ask about unsaved changes.
     ''' </summary>
     Private Sub sublSaveValues()
-        Dim vrlOUTPUTIndex As Short
+        Dim vrlOUTPUTIndex, vrlPacked As Short
 
 
         For vrlOUTPUTIndex = 0 To 15
 
-            With vrgSections(vrgCurSection).AOUTPUTS(vrlOUTPUTIndex)
+            If vrgAOUTPUTS(vrlOUTPUTIndex).AOutInUse <> 1 Then Continue For
+            With vrgSections(vrgCurSection).AOUTPUTS(vrlPacked)
 
                 .AOutERR = vrgAOUTPUTS(vrlOUTPUTIndex).AOutERR
                 .AOutInUse = vrgAOUTPUTS(vrlOUTPUTIndex).AOutInUse
@@ -108,6 +117,7 @@ Partial Friend Class frmAOutConfig
                 .AOutTYP = vrgAOUTPUTS(vrlOUTPUTIndex).AOutTYP
 
             End With
+            vrlPacked = vrlPacked + 1
 
         Next
 

@@ -96,19 +96,25 @@ Partial Friend Class frmInputIOConfig
 		vrmInpCount = vrgSections(vrgCurSection).InpCOUNT
 		
 		With vrgSections(vrgCurSection)
-            ' All 32 inputs are copied, whatever the value of InpCOUNT.
+            ' The section keeps its in-use inputs packed from index 0. Each goes to the slot of its
+            ' number (INPNum - 1), whose tab and controls show and edit it; the other slots are
+            ' marked unused.
+            For i As Short = 0 To 31
+                vrgINPUTS(i).InpInUse = 0
+            Next i
             For i As Short = 0 To 31
                 With .INPUTS(i)
-                    vrgINPUTS(i).InpInUse = .InpInUse
-                    vrgINPUTS(i).InpKONST = .InpKONST
-                    vrgINPUTS(i).InpKONSTUse = .InpKONSTUse
-                    vrgINPUTS(i).InpMAX = .InpMAX
-                    vrgINPUTS(i).InpMIN = .InpMIN
-                    vrgINPUTS(i).INPNum = .INPNum
-                    vrgINPUTS(i).InpTYP = .InpTYP
-                    vrgINPUTS(i).InpLEVEL = .InpLEVEL
-                    vrgINPUTS(i).InpDEADBAND = .InpDEADBAND
-                    vrgINPUTS(i).InpDefaultByError = .InpDefaultByError
+                    If .InpInUse <> 1 Then Continue For
+                    vrgINPUTS(.INPNum - 1).InpInUse = .InpInUse
+                    vrgINPUTS(.INPNum - 1).InpKONST = .InpKONST
+                    vrgINPUTS(.INPNum - 1).InpKONSTUse = .InpKONSTUse
+                    vrgINPUTS(.INPNum - 1).InpMAX = .InpMAX
+                    vrgINPUTS(.INPNum - 1).InpMIN = .InpMIN
+                    vrgINPUTS(.INPNum - 1).INPNum = .INPNum
+                    vrgINPUTS(.INPNum - 1).InpTYP = .InpTYP
+                    vrgINPUTS(.INPNum - 1).InpLEVEL = .InpLEVEL
+                    vrgINPUTS(.INPNum - 1).InpDEADBAND = .InpDEADBAND
+                    vrgINPUTS(.INPNum - 1).InpDefaultByError = .InpDefaultByError
                 End With
             Next i
 		End With

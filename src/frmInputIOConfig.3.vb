@@ -86,13 +86,14 @@ Partial Friend Class frmInputIOConfig
 	End Sub
 
 	''' <summary>
-	''' Copies all 32 entries of vrgINPUTS into the current section, used or not. vrgINPUTS must
-	''' hold at least 32 entries.
+	''' Packs the in-use entries of vrgINPUTS (each at the slot of its number) back into the
+	''' current section from index 0, in ascending input number, as the section keeps them.
 	''' </summary>
 	Private Sub sublSaveValues()
-		Dim Index As Short
+		Dim Index, vrlPacked As Short
 		For Index = 0 To 31
-			With vrgSections(vrgCurSection).INPUTS(Index)
+			If vrgINPUTS(Index).InpInUse <> 1 Then Continue For
+			With vrgSections(vrgCurSection).INPUTS(vrlPacked)
 				.InpInUse = vrgINPUTS(Index).InpInUse
 				.InpKONST = vrgINPUTS(Index).InpKONST
 				.InpKONSTUse = vrgINPUTS(Index).InpKONSTUse
@@ -104,6 +105,7 @@ Partial Friend Class frmInputIOConfig
 				.InpDEADBAND = vrgINPUTS(Index).InpDEADBAND
                 .InpDefaultByError = vrgINPUTS(Index).InpDefaultByError
             End With
+            vrlPacked = vrlPacked + 1
         Next Index
 
 		' Marks the dialog's edits as stored in the section.

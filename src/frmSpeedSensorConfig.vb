@@ -65,21 +65,22 @@ Friend Class frmSpeedSensorConfig
 	
 	Private Sub sublMoveVarToLocal()
 		Dim introut As Short
-        ' The loop runs over a fixed 32 entries and copies only in-use entries of type 4; other
-        ' entries in vrgINPUTS keep whatever they held before.
+        ' The loop runs over a fixed 32 entries and copies only in-use entries of type 4, each to
+        ' the slot of its number (INPNum - 1) as frmInputIOConfig keeps them and vrgSpeedIndex
+        ' points; other entries in vrgINPUTS keep whatever they held before.
         For introut = 0 To 31
             With vrgSections(vrgCurSection).INPUTS(introut)
                 If .InpTYP = 4 And .InpInUse = 1 Then
-                    vrgINPUTS(introut).InpInUse = .InpInUse
-                    vrgINPUTS(introut).InpKONST = .InpKONST
-                    vrgINPUTS(introut).InpKONSTUse = .InpKONSTUse
-                    vrgINPUTS(introut).InpMAX = .InpMAX
-                    vrgINPUTS(introut).InpMIN = .InpMIN
-                    vrgINPUTS(introut).INPNum = .INPNum
-                    vrgINPUTS(introut).InpTYP = .InpTYP
-                    vrgINPUTS(introut).InpLEVEL = .InpLEVEL
-                    vrgINPUTS(introut).InpDEADBAND = .InpDEADBAND
-                    vrgINPUTS(introut).InpDefaultByError = .InpDefaultByError
+                    vrgINPUTS(.INPNum - 1).InpInUse = .InpInUse
+                    vrgINPUTS(.INPNum - 1).InpKONST = .InpKONST
+                    vrgINPUTS(.INPNum - 1).InpKONSTUse = .InpKONSTUse
+                    vrgINPUTS(.INPNum - 1).InpMAX = .InpMAX
+                    vrgINPUTS(.INPNum - 1).InpMIN = .InpMIN
+                    vrgINPUTS(.INPNum - 1).INPNum = .INPNum
+                    vrgINPUTS(.INPNum - 1).InpTYP = .InpTYP
+                    vrgINPUTS(.INPNum - 1).InpLEVEL = .InpLEVEL
+                    vrgINPUTS(.INPNum - 1).InpDEADBAND = .InpDEADBAND
+                    vrgINPUTS(.INPNum - 1).InpDefaultByError = .InpDefaultByError
                 End If
             End With
         Next introut
@@ -87,12 +88,13 @@ Friend Class frmSpeedSensorConfig
 	
 	Private Sub sublSaveValues()
 		
-		Dim introut As Short
+		Dim introut, vrlPacked As Short
         For introut = 0 To 31
-            ' Only in-use entries of type 4 go back to the current section. This also clears
-            ' vrmChanged, so a following close does not prompt.
+            ' Only in-use entries of type 4 go back to the current section, to the entry the
+            ' section packs them in: vrlPacked counts the in-use slots below (in ascending input
+            ' number). This also clears vrmChanged, so a following close does not prompt.
             If vrgINPUTS(introut).InpTYP = 4 And vrgINPUTS(introut).InpInUse = 1 Then
-                With vrgSections(vrgCurSection).INPUTS(introut)
+                With vrgSections(vrgCurSection).INPUTS(vrlPacked)
                     .InpInUse = vrgINPUTS(introut).InpInUse
                     .InpKONST = vrgINPUTS(introut).InpKONST
                     .InpKONSTUse = vrgINPUTS(introut).InpKONSTUse
@@ -105,6 +107,7 @@ Friend Class frmSpeedSensorConfig
                     .InpDefaultByError = vrgINPUTS(introut).InpDefaultByError
                 End With
             End If
+            If vrgINPUTS(introut).InpInUse = 1 Then vrlPacked = vrlPacked + 1
         Next introut
         vrmChanged = False
     End Sub
