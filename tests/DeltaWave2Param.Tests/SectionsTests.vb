@@ -4,7 +4,14 @@ Imports DeltaWave2Param.modParamRoutines
 
 ''' <summary>Section dialog and its input, output and limit dialogs, opened as the program opens them.</summary>
 Public Class SectionsTests
+    Implements IDisposable
     Private Shared vrmStarted As Boolean
+
+    ' The main window goes after each test, so the next test's start shows a new one.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Frm(Of frmSystemConfig)().Dispose()
+        vrmStarted = False
+    End Sub
 
     ' The program's default form instance (My.Forms), which the test project's own My hides.
     Private Shared Function Frm(Of T)() As T

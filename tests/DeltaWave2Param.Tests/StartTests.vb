@@ -22,6 +22,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartLoadsDataAndShowsMainWindow()
         Dim vrlMeterType As String = "", vrlPaths As String = "", vrlTitle As String = ""
+        vrgHardware.TYP = 2 ' as a new process starts
         RunMain(Sub(f)
                     vrlMeterType = f.meterTypeComboBox.Text
                     vrlPaths = f.noOfUltrasonicPath.Text
