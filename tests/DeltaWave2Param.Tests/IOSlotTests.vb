@@ -1,18 +1,5 @@
-Imports DeltaWave2Param.modGlobalDeclare
-Imports DeltaWave2Param.modMainMod
-
 ''' <summary>Inputs and analog outputs ticked other than 1..n: the dialogs edit the section's packed entries.</summary>
 Public Class IOSlotTests
-
-    ' Runs act once the modal loop of the next dialog is running.
-    Private Shared Sub Later(ByVal act As Action)
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               act()
-                           End Sub
-        t.Start()
-    End Sub
 
     <Fact>
     Public Sub OnlyInputAndAnalogOutput2Ticked_EditsReachPackedEntry0()
@@ -27,9 +14,9 @@ Public Class IOSlotTests
             .AOutCOUNT = 1 : .AOUTPUTS(0).AOutInUse = 1 : .AOUTPUTS(0).AOutNum = 2
         End With
         Using vrlInp As New frmInputIOConfig
-            Later(Sub()
+            SectionsTests.Later(Sub()
                       vrlInp.cmbInputType(1).SelectedIndex = 4
-                      Later(Sub()
+                      SectionsTests.Later(Sub()
                                 Dim vrlSpeed As frmSpeedSensorConfig = Application.OpenForms.OfType(Of frmSpeedSensorConfig)().First()
                                 vrlSpeed.txtInputMIN.Text = "3"
                                 vrlSpeed.cmdOK.PerformClick()
@@ -40,7 +27,7 @@ Public Class IOSlotTests
             vrlInp.ShowDialog()
         End Using
         Using vrlAOut As New frmAOutConfig
-            Later(Sub()
+            SectionsTests.Later(Sub()
                       vrlAOut.txtAOutMAX(1).Text = "40"
                       vrlAOut.cmdOK.PerformClick()
                   End Sub)

@@ -20,7 +20,7 @@ Public Class ParamFileTests
     End Sub
 
     ''' <summary>Answers the file dialog titled vrlTitle with vrlFileName, as a user would.</summary>
-    Private Shared Sub AnswerDialog(ByVal vrlTitle As String, ByVal vrlFileName As String)
+    Friend Shared Sub AnswerDialog(ByVal vrlTitle As String, ByVal vrlFileName As String)
         Dim vrlTimer As New System.Windows.Forms.Timer With {.Interval = 300}
         AddHandler vrlTimer.Tick,
             Sub()

@@ -1,7 +1,3 @@
-Imports DeltaWave2Param.modGlobalDeclare
-Imports DeltaWave2Param.modMainMod
-Imports DeltaWave2Param.modParamRoutines
-
 ''' <summary>Section dialog and its input, output and limit dialogs, opened as the program opens them.</summary>
 Public Class SectionsTests
     Implements IDisposable
@@ -42,7 +38,7 @@ Public Class SectionsTests
     End Sub
 
     ' Runs act once the modal loop of the next dialog is running.
-    Private Shared Sub Later(ByVal act As Action)
+    Friend Shared Sub Later(ByVal act As Action)
         Dim t As New System.Windows.Forms.Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                t.Stop()

@@ -1,24 +1,6 @@
 ''' <summary>Statistics form: trend browsing and wave data export, as its buttons run them.</summary>
 Public Class StatisticsTests
 
-    ' Once the file dialog is open, types vrlPath into it and presses its Open button.
-    Private Sub sublChooseInDialog(ByVal vrlPath As String)
-        Dim vrlTimer As New Timer With {.Interval = 500}
-        AddHandler vrlTimer.Tick, Sub()
-                                      For Each vrlForm As Form In Application.OpenForms
-                                          If vrlForm.AcceptButton IsNot Nothing Then
-                                              vrlTimer.Stop()
-                                              For Each vrlControl As Control In vrlForm.Controls
-                                                  If TypeOf vrlControl Is ComboBox AndAlso CType(vrlControl, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then vrlControl.Text = vrlPath
-                                              Next
-                                              vrlForm.AcceptButton.PerformClick()
-                                              Exit For
-                                          End If
-                                      Next
-                                  End Sub
-        vrlTimer.Start()
-    End Sub
-
     <Fact>
     Public Sub TrendFileLinesAndFieldsGoToDebugOutput()
         Dim vrlTrend As String = Path.Combine(Path.GetTempPath(), "issue7-test.trend")
@@ -28,7 +10,7 @@ Public Class StatisticsTests
         Trace.Listeners.Add(vrlListener)
         Using vrlForm As New frmStatMainForm
             vrlForm.Show()
-            sublChooseInDialog(vrlTrend)
+            ParamFileTests.AnswerDialog(fncgGetMes(78), vrlTrend)
             vrlForm.cmdBrowseData.PerformClick()
         End Using
         Trace.Listeners.Remove(vrlListener)
@@ -52,7 +34,7 @@ Public Class StatisticsTests
         End Using
         Using vrlForm As New frmStatMainForm
             vrlForm.Show()
-            sublChooseInDialog(vrlWave)
+            ParamFileTests.AnswerDialog(fncgGetMes(78), vrlWave)
             vrlForm.cmdShowWaveData.PerformClick()
         End Using
         Dim vrlCsv As String = Path.Combine(Path.GetDirectoryName(GetType(frmStatMainForm).Assembly.Location), "samples.csv")
