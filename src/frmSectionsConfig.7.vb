@@ -132,7 +132,7 @@ Partial Friend Class frmSectionsConfig
                             vllBox = fnclGetInpPathObject(vllCntrl, True)
                             ' INPNum is 1-based and the box index is 0-based. INPNum 1 checks box
                             ' 0, and INPNum must not exceed the number of boxes in the array.
-                            vllBox(.INPUTS(vllCntrl1).INPNum - 1).Checked = True
+                            vllBox(.INPUTS(vllCntrl1).INPNum - 1).CheckState = CheckState.Checked
                         Else
                             .InpCOUNT = .InpCOUNT - 1
                         End If
@@ -149,7 +149,7 @@ Partial Friend Class frmSectionsConfig
                         End If
                         If .AOUTPUTS(vllCntrl1).AOutInUse = 1 And .AOUTPUTS(vllCntrl1).AOutNum > 0 Then
                             vllBox = fnclGetA_DOutObject(vllCntrl, True)
-                            vllBox(.AOUTPUTS(vllCntrl1).AOutNum - 1).Checked = True
+                            vllBox(.AOUTPUTS(vllCntrl1).AOutNum - 1).CheckState = CheckState.Checked
                         Else
                             .AOutCOUNT = .AOutCOUNT - 1
                         End If
@@ -166,7 +166,7 @@ Partial Friend Class frmSectionsConfig
                         End If
                         If .DOUTPUTS(vllCntrl1).DOutInUse = 1 And .DOUTPUTS(vllCntrl1).DOutNum > 0 Then
                             vllBox = fnclGetA_DOutObject(vllCntrl, False)
-                            vllBox(.DOUTPUTS(vllCntrl1).DOutNum - 1).Checked = True
+                            vllBox(.DOUTPUTS(vllCntrl1).DOutNum - 1).CheckState = CheckState.Checked
                         Else
                             .DOutCOUNT = .DOutCOUNT - 1
                         End If
@@ -176,7 +176,8 @@ Partial Friend Class frmSectionsConfig
                 txtBURNOUT(vllCntrl).Text() = fncgAddLeftOfDec(Trim(Str(.BURNOUT)))
                 txtLOWFLOWCUTOFF(vllCntrl).Text() = fncgAddLeftOfDec(Trim(Str(.LOWFLOWCUTOFF)))
                 txtLOWLEVELCUTOFF(vllCntrl).Text() = fncgAddLeftOfDec(Trim(Str(.LOWLEVELCUTOFF)))
-                txtWRITETRENDS(vllCntrl).Text() = fncgAddLeftOfDec(Trim(Str(.WRITETRENDS)))
+                ' WRITETRENDS is one value of the unit, kept in section 0; only page 1 has its box in the array.
+                If vllCntrl = 0 Then txtWRITETRENDS(0).Text() = fncgAddLeftOfDec(Trim(Str(.WRITETRENDS)))
                 ' Length is the number of medium combo boxes, not the number of list entries. A
                 ' MEDIUM.TYP of that value or above falls back to the first entry, and lower
                 ' values go straight into SelectedIndex.
@@ -241,7 +242,7 @@ Partial Friend Class frmSectionsConfig
                     End If
                     If .PATHS(vllCntrl1).PathInUse = 1 And .PATHS(vllCntrl1).PathNUM > 0 Then
                         vllBox = fnclGetInpPathObject(vllCntrl, False)
-                        vllBox(.PATHS(vllCntrl1).PathNUM - 1).Checked = True
+                        vllBox(.PATHS(vllCntrl1).PathNUM - 1).CheckState = CheckState.Checked
                     Else
                         .PathCOUNT = .PathCOUNT - 1
                     End If

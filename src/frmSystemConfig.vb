@@ -639,10 +639,6 @@ Friend Class frmSystemConfig
 
         Dim vrlCurLanguage As Short = 0
 
-        vrgInitUnit = True
-        Call fncgLoadParamDefaults()
-        vrgInitUnit = False
-        txtUnitID.Text = vrgCurUnitConfig.UnitName
         vrgInstrumentSelected = True
 
         If vrgInstrumentSelected Then
@@ -682,6 +678,10 @@ Friend Class frmSystemConfig
                         vrgCurParamFile = fncgRemoveRightNulls(.ReturnPath)
                         Me.Text = "Branotix - Delta2Wave Parameter  - " & vrgFSys.GetFileName(vrgCurParamFile)
 
+                        vrgInitUnit = True
+                        Call fncgLoadParamDefaults()
+                        vrgInitUnit = False
+                        txtUnitID.Text = vrgCurUnitConfig.UnitName
                         vrlRetValue = fncgLoadParamFile(vrgCurParamFile)
                         ' From now on, slot and section edits ask before reloading the defaults.
                         vrgNewFile = False
@@ -699,6 +699,7 @@ Friend Class frmSystemConfig
 
                         txtUnitID.Text = vrgCurUnitConfig.UnitName
                         vrmInit = False
+                        vrmChanged = False
 
                         Call sublCalcAndDispUnits()
                         ' The writer takes the number of analog and digital outputs from the slots.

@@ -56,6 +56,24 @@ Public Class ParamFileTests
     End Sub
 
     <Fact>
+    Public Sub OpenOfASecondFileAsksNothingAndLeavesTheFirst()
+        Dim vrlFirst = vrmDir & "issue10first.par", vrlSecond = vrmDir & "issue10second.par"
+        File.WriteAllText(vrlFirst, "[CONFIGURATION]" & vbCrLf & "UNITNAME=FIRST" & vbCrLf & "[SECTION_01]" & vbCrLf & "BURNOUT=5" & vbCrLf & "[SECTION_02]" & vbCrLf & "BURNOUT=7")
+        File.WriteAllText(vrlSecond, "[CONFIGURATION]" & vbCrLf & "UNITNAME=SECOND")
+        Dim vrlText = File.ReadAllText(vrlFirst), vrlSeen As New List(Of String)
+        AnswerDialog(fncgGetMes(78), vrlFirst)
+        vrmForm.mnuParamFileOpen_Click(Nothing, EventArgs.Empty)
+        SectionsTests.AnswerMsgBox("Yes", vrlSeen)
+        AnswerDialog(fncgGetMes(78), vrlSecond)
+        vrmForm.mnuParamFileOpen_Click(Nothing, EventArgs.Empty)
+        Dim vrlAfter = File.ReadAllText(vrlFirst)
+        File.Delete(vrlFirst) : File.Delete(vrlSecond)
+        Assert.Empty(vrlSeen)
+        Assert.Equal(vrlText, vrlAfter)
+        Assert.Equal("SECOND", vrmForm.txtUnitID.Text)
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesTheCurrentFile()
         vrgCurParamFile = vrmDir & "issue3save.par"
         vrgNewFile = False

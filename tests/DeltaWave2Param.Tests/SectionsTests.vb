@@ -55,7 +55,7 @@ Public Class SectionsTests
     End Sub
 
     ' Closes the next message box (Mono's MessageBoxForm) with the button whose text holds vrlButton.
-    Private Shared Sub AnswerMsgBox(ByVal vrlButton As String, ByVal vrlSeen As List(Of String))
+    Friend Shared Sub AnswerMsgBox(ByVal vrlButton As String, ByVal vrlSeen As List(Of String))
         Later(Sub()
                   For Each vrlForm As Form In Application.OpenForms
                       If vrlForm.GetType().Name.Contains("MessageBox") Then
@@ -72,6 +72,44 @@ Public Class SectionsTests
     Private Shared Function ParText() As String
         Return File.ReadAllText(vrmParFile).Replace(" ", "")
     End Function
+
+    <Fact>
+    Public Sub TwoSectionFile_SecondPageShowsItsValuesAndItsEditIsSaved()
+        Dim vrlShown As String = Nothing
+        StartProgram()
+        File.WriteAllText(vrmParFile, "[CONFIGURATION]" & vbCrLf & "UNITNAME=TWO" & vbCrLf & "[SECTION_01]" & vbCrLf & "BURNOUT=5" & vbCrLf & "[PATH_01]" & vbCrLf & "PATH_01_INP=1" & vbCrLf &
+                          "[SECTION_02]" & vbCrLf & "BURNOUT=7" & vbCrLf & "[PATH_02]" & vbCrLf & "PATH_01_INP=2" & vbCrLf & "[OPTIONS]" & vbCrLf & "WRITETRENDS=3" & vbCrLf & "[HARDWARE]" & vbCrLf & "TYP=2")
+        ParamFileTests.AnswerDialog(fncgGetMes(78), vrmParFile)
+        Frm(Of frmSystemConfig)().mnuParamFileOpen_Click(Nothing, EventArgs.Empty)
+        Later(Sub()
+                  With Frm(Of frmSectionsConfig)()
+                      vrlShown = .txtBURNOUT(1).Text & " " & .txtWRITETRENDS(0).Text
+                      .txtBURNOUT(1).Text = "9"
+                      .cmdOK.PerformClick()
+                  End With
+              End Sub)
+        Frm(Of frmSystemConfig)().cmdShowSection.PerformClick()
+        Assert.Equal("7 3", vrlShown)
+        Assert.Matches("\[SECTION_02\][^\[]*BURNOUT=9", ParText())
+        Assert.Contains("WRITETRENDS=3", ParText())
+    End Sub
+
+    <Fact>
+    Public Sub PathOfOneSection_StaysLockedInTheOthersWhenReopened()
+        Dim vrlFree As Boolean = True
+        InSections(Sub()
+                       Frm(Of frmSectionsConfig)().chkPATH_1(1).CheckState = CheckState.Checked
+                       Frm(Of frmSectionsConfig)().cmdOK.PerformClick()
+                   End Sub)
+        ' The next start of the program opens a new dialog on the saved sections.
+        Frm(Of frmSectionsConfig)().Dispose()
+        Later(Sub()
+                  vrlFree = Frm(Of frmSectionsConfig)().chkPATH_2(1).Enabled
+                  Frm(Of frmSectionsConfig)().cmdOK.PerformClick()
+              End Sub)
+        Frm(Of frmSystemConfig)().cmdShowSection.PerformClick()
+        Assert.False(vrlFree)
+    End Sub
 
     <Fact>
     Public Sub SectionDialog_OkCommitsComboValuesAndCheckBoxesAndSaves()
@@ -186,7 +224,7 @@ Public Class SectionsTests
                            ' Checked boxes are packed to the front with their 1-based numbers; other sections lose the row.
                            Assert.Equal(2, CInt(vrgSections(0).PathCOUNT))
                            Assert.Equal(4, CInt(vrgSections(0).PATHS(1).PathNUM))
-                           Assert.False(.chkPATH_2(3).Visible)
+                           Assert.False(.chkPATH_2(3).Enabled)
                            AnswerMsgBox("Yes", vrlSeen)
                            .cmdCancel.PerformClick()
                        End With
