@@ -176,6 +176,7 @@ Friend Class frmGeometry
         '           Check for , in input values and replace it with .
         '           Update values in vrgELEVATIONS
         '           Update listbox
+        '           Check the order of all points
         '           Reset element no of current elevation
         '       Exit function
         '
@@ -205,6 +206,8 @@ Friend Class frmGeometry
         ' Uses the same bottom-up number as sublAddAndUpdateList, Count - index: index 0 of 4
         ' items is "L 4".
         lstElevations.Items.Item(vrlCurElev) = vrlListText
+        '           Check the order of all points
+        vrlReturnVal = fnclCheckElevValuesForInc()
         '           Reset element no of current elevation
 
         If vrlReturnVal = -1 Then

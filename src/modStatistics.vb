@@ -46,8 +46,8 @@ Module modStatistics
         End If
         vrlElem = ""
         For vrlIndex = 1 To Len(vrlLine)
-            ' Only a delimiter prints the collected text, so the field after the last delimiter is
-            ' never printed: "a;b;c" prints "a" and "b".
+            ' A delimiter prints the collected text; the field after the last one is printed after
+            ' the loop: "a;b;c" prints "a", "b" and "c".
             If Mid(vrlLine, vrlIndex, 1) = vrlDelim Then
                 Debug.Print(vrlElem)
                 vrlElem = ""
@@ -55,6 +55,7 @@ Module modStatistics
                 vrlElem = vrlElem + Mid(vrlLine, vrlIndex, 1)
             End If
         Next
+        Debug.Print(vrlElem)
     End Function
 
 End Module

@@ -129,6 +129,38 @@ Public Class SectionDialogsTests
     End Sub
 
     <Fact>
+    Public Sub GeometryPointOutOfOrderBringsItsMessageAndGoesBackToThatPoint()
+        Dim vrlGeo As frmGeometry = Nothing
+        Dim vrlSeen As New System.Collections.Generic.List(Of String)
+        Dim vrlIndex As Integer
+        fnclRunSectionDialog(
+            Sub()
+                vrgCurSections(0).TYP = 1
+                vrgCurSections(0).E_TYP = 2
+            End Sub,
+            Sub() fnclForm(Of frmSectionsConfig)()._cmdDefineElevations_0.PerformClick(),
+            Sub()
+                vrlGeo = fnclForm(Of frmGeometry)()
+                vrlGeo.txtElevationLEVEL.Text = "3" : vrlGeo.txtElevationDISTANCE.Text = "5"
+                vrlGeo.cmdSaveElevation.PerformClick()
+                ' Level 3.5 under the point at 3: the points are kept from the highest down.
+                vrlGeo.lstElevations.SelectedIndex = 1
+                vrlGeo.txtElevationLEVEL.Text = "3.5" : vrlGeo.txtElevationDISTANCE.Text = "2"
+                vrlGeo.cmdSaveElevation.PerformClick()
+                vrlIndex = vrlGeo.lstElevations.SelectedIndex
+            End Sub,
+            Sub()
+                For Each vrlBox As Form In Application.OpenForms
+                    If vrlBox.GetType().Name.Contains("MessageBox") Then vrlSeen.Add(vrlBox.Text) : vrlBox.Close() : Exit For
+                Next
+            End Sub,
+            Sub() vrlGeo.cmdOK.PerformClick())
+        vrlGeo.Dispose()
+        Assert.Single(vrlSeen)
+        Assert.Equal(0, vrlIndex)
+    End Sub
+
+    <Fact>
     Public Sub IndividualCurveKeepsTheSavedRowAndIsSaved()
         Dim vrlCurve As frmIndividualCurve = Nothing
         Dim vrlRow As Integer

@@ -4,7 +4,7 @@ Public Class StatisticsTests
     <Fact>
     Public Sub TrendFileLinesAndFieldsGoToDebugOutput()
         Dim vrlTrend As String = Path.Combine(Path.GetTempPath(), "issue7-test.trend")
-        File.WriteAllText(vrlTrend, "t1;4.5;" & vbCrLf & "t2;5.5;")
+        File.WriteAllText(vrlTrend, "t1;4.5;" & vbCrLf & "2024-03-01 08:00;12.50;1480;A1")
         Dim vrlOutput As New StringWriter
         Dim vrlListener As New TextWriterTraceListener(vrlOutput)
         Trace.Listeners.Add(vrlListener)
@@ -15,7 +15,7 @@ Public Class StatisticsTests
         End Using
         Trace.Listeners.Remove(vrlListener)
         File.Delete(vrlTrend)
-        Assert.Contains(String.Join(Environment.NewLine, {"t1;4.5;", "t1", "4.5", "t2;5.5;", "t2", "5.5", vrlTrend}), vrlOutput.ToString())
+        Assert.Contains(String.Join(Environment.NewLine, {"t1;4.5;", "t1", "4.5", "", "2024-03-01 08:00;12.50;1480;A1", "2024-03-01 08:00", "12.50", "1480", "A1", vrlTrend}), vrlOutput.ToString())
     End Sub
 
     <Fact>
