@@ -92,15 +92,18 @@ Public Class SectionDialogsTests
         End Try
     End Function
 
+    ' Open channel with a profile of levels and widths: the section dialog's Define Levels opens frmGeometry.
+    Private Shared Sub sublOpenChannelProfile()
+        vrgCurSections(0).TYP = 1
+        vrgCurSections(0).E_TYP = 2
+    End Sub
+
     <Fact>
     Public Sub GeometryPointsAreAddedChangedRemovedDrawnAndSaved()
         Dim vrlGeo As frmGeometry = Nothing
         Dim vrlDrawn As Boolean
         Dim vrlPar As String = fnclRunSectionDialog(
-            Sub()
-                vrgCurSections(0).TYP = 1
-                vrgCurSections(0).E_TYP = 2
-            End Sub,
+            AddressOf sublOpenChannelProfile,
             Sub() fnclForm(Of frmSectionsConfig)()._cmdDefineElevations_0.PerformClick(),
             Sub()
                 vrlGeo = fnclForm(Of frmGeometry)()
@@ -134,10 +137,7 @@ Public Class SectionDialogsTests
         Dim vrlSeen As New System.Collections.Generic.List(Of String)
         Dim vrlIndex As Integer
         fnclRunSectionDialog(
-            Sub()
-                vrgCurSections(0).TYP = 1
-                vrgCurSections(0).E_TYP = 2
-            End Sub,
+            AddressOf sublOpenChannelProfile,
             Sub() fnclForm(Of frmSectionsConfig)()._cmdDefineElevations_0.PerformClick(),
             Sub()
                 vrlGeo = fnclForm(Of frmGeometry)()
