@@ -681,7 +681,6 @@ Friend Class frmSystemConfig
                         vrgInitUnit = True
                         Call fncgLoadParamDefaults()
                         vrgInitUnit = False
-                        txtUnitID.Text = vrgCurUnitConfig.UnitName
                         vrlRetValue = fncgLoadParamFile(vrgCurParamFile)
                         ' From now on, slot and section edits ask before reloading the defaults.
                         vrgNewFile = False

@@ -149,11 +149,7 @@ Public Class SectionDialogsTests
                 vrlGeo.cmdSaveElevation.PerformClick()
                 vrlIndex = vrlGeo.lstElevations.SelectedIndex
             End Sub,
-            Sub()
-                For Each vrlBox As Form In Application.OpenForms
-                    If vrlBox.GetType().Name.Contains("MessageBox") Then vrlSeen.Add(vrlBox.Text) : vrlBox.Close() : Exit For
-                Next
-            End Sub,
+            Sub() SectionsTests.AnswerOpenMsgBox("OK", vrlSeen),
             Sub() vrlGeo.cmdOK.PerformClick())
         vrlGeo.Dispose()
         Assert.Single(vrlSeen)

@@ -56,17 +56,20 @@ Public Class SectionsTests
 
     ' Closes the next message box (Mono's MessageBoxForm) with the button whose text holds vrlButton.
     Friend Shared Sub AnswerMsgBox(ByVal vrlButton As String, ByVal vrlSeen As List(Of String))
-        Later(Sub()
-                  For Each vrlForm As Form In Application.OpenForms
-                      If vrlForm.GetType().Name.Contains("MessageBox") Then
-                          vrlSeen.Add(vrlForm.Text)
-                          For Each vrlCtl As Control In vrlForm.Controls
-                              If TypeOf vrlCtl Is Button AndAlso vrlCtl.Text.Contains(vrlButton) Then CType(vrlCtl, Button).PerformClick()
-                          Next
-                          Exit Sub
-                      End If
-                  Next
-              End Sub)
+        Later(Sub() AnswerOpenMsgBox(vrlButton, vrlSeen))
+    End Sub
+
+    ' Closes the message box open now, if any, with the button whose text holds vrlButton.
+    Friend Shared Sub AnswerOpenMsgBox(ByVal vrlButton As String, ByVal vrlSeen As List(Of String))
+        For Each vrlForm As Form In Application.OpenForms
+            If vrlForm.GetType().Name.Contains("MessageBox") Then
+                vrlSeen.Add(vrlForm.Text)
+                For Each vrlCtl As Control In vrlForm.Controls
+                    If TypeOf vrlCtl Is Button AndAlso vrlCtl.Text.Contains(vrlButton) Then CType(vrlCtl, Button).PerformClick()
+                Next
+                Exit Sub
+            End If
+        Next
     End Sub
 
     Private Shared Function ParText() As String
