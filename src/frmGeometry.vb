@@ -553,7 +553,7 @@ Friend Class frmGeometry
                 '           else select item at Index 0 and mark it as last activated element
                 If lstElevations.SelectedIndex > -1 Then
                     lstElevations.Items.Insert(lstElevations.SelectedIndex, "S " & Trim(Str(lstElevations.SelectedIndex)))
-                    vrlActSectionIndex = lstElevations.SelectedIndex
+                    vrlActSectionIndex = vrlActSectionIndex + 1
                 Else
                     lstElevations.Items.Insert(0, "S 0")
                     vrlActSectionIndex = 0

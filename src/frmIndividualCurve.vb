@@ -441,7 +441,7 @@ Friend Class frmIndividualCurve
                 ' Inserting at the selected index puts the new row directly above it, one L number
                 ' higher; sublAddAndUpdateList then replaces the placeholder text.
                 .Items.Insert(.SelectedIndex, "S " & Trim(Str(.SelectedIndex)))
-                vrlCounter2 = .SelectedIndex
+                vrlCounter2 = vrlCounter2 + 1
             Else
                 .Items.Insert(0, "S 0")
                 vrlCounter2 = 0

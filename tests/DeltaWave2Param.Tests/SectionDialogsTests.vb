@@ -157,7 +157,7 @@ Public Class SectionDialogsTests
     End Sub
 
     <Fact>
-    Public Sub IndividualCurveKeepsTheSavedRowAndIsSaved()
+    Public Sub IndividualCurveKeepsTheSavedRowAddsBetweenRowsAndIsSaved()
         Dim vrlCurve As frmIndividualCurve = Nothing
         Dim vrlRow As Integer
         Dim vrlPar As String = fnclRunSectionDialog(
@@ -171,12 +171,16 @@ Public Class SectionDialogsTests
                 vrlCurve.txtElevationLEVEL.Text = "0.5" : vrlCurve.txtElevationDISTANCE.Text = "1"
                 vrlCurve.cmdSaveElevation.PerformClick()
                 vrlRow = vrlCurve.lstElevations.SelectedIndex
+                ' Add with the lower row selected: the new row comes between the two and is selected.
+                vrlCurve.cmdAddElevation.PerformClick()
+                vrlCurve.txtElevationLEVEL.Text = "1" : vrlCurve.txtElevationDISTANCE.Text = "2"
+                vrlCurve.cmdSaveElevation.PerformClick()
                 vrlCurve.cmdOK.PerformClick()
             End Sub)
         vrlCurve.Dispose()
         Assert.Equal(1, vrlRow)
-        Assert.Equal(0.5, vrgCurSections(0).MANNINGS.FLOW_ELEVATIONS(1).H)
-        Assert.Contains("COUNT=2" & vbLf & "H_01=0.5" & vbLf & "Q_01=1" & vbLf & "H_02=2" & vbLf & "Q_02=4", vrlPar)
+        Assert.Equal(1.0, vrgCurSections(0).MANNINGS.FLOW_ELEVATIONS(1).H)
+        Assert.Contains("COUNT=3" & vbLf & "H_01=0.5" & vbLf & "Q_01=1" & vbLf & "H_02=1" & vbLf & "Q_02=2" & vbLf & "H_03=2" & vbLf & "Q_03=4", vrlPar)
     End Sub
 
     <Fact>
