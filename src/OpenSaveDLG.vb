@@ -65,22 +65,22 @@ Class OpenSaveDLG
         Dim OFN As OPENFILENAME
 
         ' The API uses this size to tell which version of the structure it was given.
-        OFN.lStructSize = Len(OFN) ' set the structure size
+        OFN.lStructSize = System.Runtime.InteropServices.Marshal.SizeOf(OFN) ' set the structure size
         OFN.hwnd = Owner ' set the owner of the dialog
         OFN.lpstrTitle = DialogTitle ' could store this in a class variable
         ' The dialog writes the chosen path into this buffer. A FileName longer than 250
         ' characters gives a negative count, and New String throws.
         OFN.lpstrFile = FileName & New String(Chr(0), 250 - Len(FileName)) ' create buffer for return, set init file name
-        OFN.nMaxFile = 255
+        OFN.nMaxFile = Len(OFN.lpstrFile)
         OFN.lpstrFileTitle = New String(Chr(0), 255) ' create buffer
         OFN.nMaxFileTitle = 255
         OFN.lpstrFilter = Filter_Renamed
         OFN.nFilterIndex = 1
         OFN.lpstrInitialDir = InitDir
         OFN.Flags = OFN_ALLOWMULTISELECT
-        ' This is an assignment, not Or, so a ReadOnly dialog loses the multiselect flag set just
+        ' Combined with Or, so a ReadOnly dialog keeps the multiselect flag set just
         ' above.
-        If ReadOnlyVAR = True Then OFN.Flags = OFN_READONLY
+        If ReadOnlyVAR = True Then OFN.Flags = OFN.Flags Or OFN_READONLY
         ' Without OFN_EXPLORER the old-style dialog is shown; otherwise the Explorer-style one.
         If OldStyle = True Then
             OFN.Flags = OFN.Flags Or OFN_ALLOWMULTISELECT
