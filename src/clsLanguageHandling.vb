@@ -199,6 +199,7 @@ Friend Class clsLanguageHandling
                 vrmOrigUIText.FormName = ""
                 vrmOrigUIText.ControlName = ""
                 vrmOrigUIText.TextUI = ""
+                vrmOrigUIText.TTText = ""
                 vrfOK = fnclPutOrigUITexts(value)
             Else
                 vrfOK = fnclGetOrigUITexts(value)
@@ -401,6 +402,7 @@ Friend Class clsLanguageHandling
             If vrmUIFileOpen Then
                 CloseUIAccess()
             End If
+            OrigCloseUIAccess()
             ' A Kill error, such as a missing file, is ignored.
             On Error Resume Next
 
@@ -491,6 +493,7 @@ Friend Class clsLanguageHandling
             If vrmMsgFileOpen Then
                 CloseMsgAccess()
             End If
+            OrigCloseMsgAccess()
             On Error Resume Next
 
             If vrmFilesLocation = "" Then
@@ -822,7 +825,7 @@ Friend Class clsLanguageHandling
         Dim vrlFileName As String
         Dim vrlFileNum As Short
 
-        If vrmFilesLocation = "" Then
+        If vrmOrigFilesLocation = "" Then
             vrlFileName = My.Application.Info.DirectoryPath & "\"
         Else
             vrlFileName = vrmOrigFilesLocation & "\"
@@ -891,7 +894,7 @@ Friend Class clsLanguageHandling
         Dim vrlFileNum As Short
         Dim vrlCount As Short
 
-        vrlFileName = vrmFilesLocation & "\" & cnmOrigFileName & vrmCurProject & cnmProjectFileExt
+        vrlFileName = fnclFilesFolder() & "\" & cnmOrigFileName & vrmCurProject & cnmProjectFileExt
         vrlFileNum = FreeFile()
         FileOpen(vrlFileNum, vrlFileName, OpenMode.Output)
         PrintLine(vrlFileNum, vrmCurProject)
@@ -902,6 +905,13 @@ Friend Class clsLanguageHandling
         FileClose(vrlFileNum)
 
     End Sub
+
+    Private Function fnclFilesFolder() As String
+        If vrmFilesLocation = "" Then
+            Return My.Application.Info.DirectoryPath
+        End If
+        Return vrmFilesLocation
+    End Function
 
     ''' <summary>
     ''' The new language starts with a copy of the ORIG UI and message files, so it holds the
@@ -937,8 +947,8 @@ Friend Class clsLanguageHandling
         sublCloseOrigUIFile()
 
         'now copy Original UI File into new one
-        vrlFileName = vrmFilesLocation & "\" & cnmOrigFileName & vrmCurProject & cnmUIFileExt
-        vrlNewFileName = vrmFilesLocation & "\" & vrlLanguageName & vrmCurProject & cnmUIFileExt
+        vrlFileName = fnclFilesFolder() & "\" & cnmOrigFileName & vrmCurProject & cnmUIFileExt
+        vrlNewFileName = fnclFilesFolder() & "\" & vrlLanguageName & vrmCurProject & cnmUIFileExt
 
         vrlFoundFile = Dir(vrlNewFileName)
         If vrlFoundFile <> "" Then
@@ -957,8 +967,8 @@ Friend Class clsLanguageHandling
         End If
 
         'now copy Original Message File into new one
-        vrlFileName = vrmFilesLocation & "\" & cnmOrigFileName & vrmCurProject & cnmMsgFileExt
-        vrlNewFileName = vrmFilesLocation & "\" & vrlLanguageName & vrmCurProject & cnmMsgFileExt
+        vrlFileName = fnclFilesFolder() & "\" & cnmOrigFileName & vrmCurProject & cnmMsgFileExt
+        vrlNewFileName = fnclFilesFolder() & "\" & vrlLanguageName & vrmCurProject & cnmMsgFileExt
 
         vrlFoundFile = Dir(vrlNewFileName)
         If vrlFoundFile <> "" Then
