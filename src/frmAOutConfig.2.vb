@@ -207,7 +207,7 @@ Partial Friend Class frmAOutConfig
                             txtAOutMIN(vlrI).Text = fncgAddLeftOfDec(Trim(Str(.AOutMIN)))
                             txtAOutMAX(vlrI).Text = fncgAddLeftOfDec(Trim(Str(.AOutMAX)))
 
-                            txtAOutERR(vlrI).Text = fnclCalcErrorCurrentmA(vlrI)
+                            txtAOutERR(vlrI).Text = fnclCalcErrorCurrentmA(vlrPointer)
                             Exit For
 
                         End If
@@ -280,6 +280,7 @@ Partial Friend Class frmAOutConfig
             vrgAOUTPUTS(Index).AOutTYP = .SelectedIndex
 
         End With
+        vrmChanged = True
 
     End Sub
 
