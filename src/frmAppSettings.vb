@@ -7,6 +7,7 @@ Friend Class frmAppSettings
 	
 	Dim vrmChanged As Boolean
 	Dim vrmInit As Boolean
+	Dim vrmOrigCheckLimits As System.Windows.Forms.CheckState
 	
 	
 	Private Sub chkAppCheckLimits_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkAppCheckLimits.CheckStateChanged
@@ -53,6 +54,7 @@ Friend Class frmAppSettings
 		End If
 		
 		chkAppCheckLimits.CheckState = vrgCheckLimits
+		vrmOrigCheckLimits = chkAppCheckLimits.CheckState
 		vrmInit = False
 	End Sub
 	
@@ -66,6 +68,7 @@ Friend Class frmAppSettings
 			If iReply = MsgBoxResult.No Then
 				Cancel = True
 			Else
+				vrgCheckLimits = vrmOrigCheckLimits
 				vrmChanged = False
 			End If
 		End If

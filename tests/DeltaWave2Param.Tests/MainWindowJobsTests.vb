@@ -48,6 +48,14 @@ Public Class MainWindowJobsTests
             vrgCheckLimits = 1
             fncgLoadAppSettings()
             Assert.Equal(0S, vrgCheckLimits)
+            ' Cancel, with the change discarded, leaves the setting as it was.
+            vrlForm.Dispose()
+            vrlForm = New frmAppSettings
+            vrlForm.Show()
+            vrlForm.chkAppCheckLimits.CheckState = CheckState.Checked
+            SectionsTests.AnswerMsgBox("Yes", New List(Of String))
+            vrlForm.cmdCancel.PerformClick()
+            Assert.Equal(0S, vrgCheckLimits)
         Finally
             vrlForm.Dispose()
             File.WriteAllText(vrmGeneral, vrlSaved)
