@@ -434,7 +434,7 @@ Friend Class frmIndividualCurve
 			vrgMANNING.FLOW_ELEVATIONS(vrlCounter2).Q = 0
 			
 			'Set Counter
-			lblElevCount.Text = fncgGetMes((86)) & " " & Trim(Str(vrgMANNING.FLOW_ELEV_COUNT))
+			lblElevCount.Text = fncgGetMes((86)) & " " & Trim(Str(.Items.Count + 1))
 			
 			'Add new empty string
             If .SelectedIndex > -1 Then
@@ -524,6 +524,7 @@ Friend Class frmIndividualCurve
 			' row was last.
 			If .Items.Count > 0 Then
 				.SelectedIndex = vrlCounter2
+				vrmLastClick = vrlCounter2
 			Else
 				' The guard stays set while the boxes are reset, otherwise TextChanged would add a
 				' row back to the empty list.
@@ -662,8 +663,12 @@ Friend Class frmIndividualCurve
 		If lstElevations.Items.Count = 0 Then
 			' On an empty list the first keystroke adds a row, so the typed value has a slot to be
 			' stored in.
+			Dim vrtTyped As String = txtElevationLEVEL.Text
 			Call cmdAddElevation_Click(cmdAddElevation, New System.EventArgs())
 			lstElevations.SelectedIndex = 0
+			vrmElevInit = True
+			txtElevationLEVEL.Text = vrtTyped
+			txtElevationLEVEL.SelectionStart = Len(vrtTyped)
 		End If
 		Call fncgNumericInputHandle(txtElevationLEVEL, (5), (0))
 		'Restore Update event
@@ -682,8 +687,12 @@ Friend Class frmIndividualCurve
 		'If list empty then add line
 		If lstElevations.Items.Count = 0 Then
 			' Same as for the level box: an empty list gets a row before the value is taken.
+			Dim vrtTyped As String = txtElevationDISTANCE.Text
 			Call cmdAddElevation_Click(cmdAddElevation, New System.EventArgs())
 			lstElevations.SelectedIndex = 0
+			vrmElevInit = True
+			txtElevationDISTANCE.Text = vrtTyped
+			txtElevationDISTANCE.SelectionStart = Len(vrtTyped)
 		End If
 		Call fncgNumericInputHandle(txtElevationDISTANCE, (5), (0))
 		'Restore Update event
