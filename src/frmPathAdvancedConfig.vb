@@ -118,8 +118,9 @@ Friend Class frmPathAdvancedConfig
 
     Private Sub sublCopyValues()
         Dim vlmPath As Short
-        ' Paths 0 to 15 are written. The current path is skipped and keeps its stored values until
-        ' OK is pressed.
+        ' The current path is saved first, then paths 0 to 15 other than it are written from the
+        ' same working copy.
+        sublSaveValues()
         For vlmPath = 0 To 15
             If vlmPath <> vrgCurPath Then
                 With vrgPATHS(vlmPath)
@@ -191,11 +192,11 @@ Friend Class frmPathAdvancedConfig
 		On Error GoTo 0
 		If cmbPathADC.Items.Count > 0 Then
 			If vlmIndex = -1 Then
-				' This is the fallback when the stored value is not in the file, and it needs at
-				' least three entries in the list. vrmInit is still True here, so PathADC keeps
+				' This is the fallback when the stored value is not in the file; with fewer than
+				' three entries the last one is shown. vrmInit is still True here, so PathADC keeps
 				' the unmatched value. OK then saves that value unchanged unless the user picks an
 				' entry.
-				cmbPathADC.SelectedIndex = 2
+				cmbPathADC.SelectedIndex = Math.Min(2, cmbPathADC.Items.Count - 1)
 			End If
 		End If
 		' Signal Min and Max are editable only while AGC is on; chkPathAGC_CheckStateChanged keeps
