@@ -467,7 +467,7 @@ Partial Friend Class frmSectionsConfig
 		' Changing the geometry runs the PIPE_SWITCH_OFF range check again after the new E_TYP is
 		' stored.
 		LimIndex = fncgGetLimitIndex("PIPE_SWITCH_OFF")
-		fncgCheckLimits(LimIndex, txtPIPE_SWITCH_OFF(0), False)
+		fncgCheckLimits(LimIndex, txtPIPE_SWITCH_OFF(cmbIndex), False)
 	End Sub
 	
 	
