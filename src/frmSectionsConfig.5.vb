@@ -251,6 +251,7 @@ Partial Friend Class frmSectionsConfig
                     vrgSections(vrlIndex).ELEVATIONS(vrlCounter).Elevation = 0
                     vrgSections(vrlIndex).ELEVATIONS(vrlCounter).WidthOnElevation = 0
                 Next vrlCounter
+                vrgSections(vrlIndex).E_COUNT = 0
         End Select
     End Function
 
