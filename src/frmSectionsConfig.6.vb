@@ -160,13 +160,13 @@ Partial Friend Class frmSectionsConfig
         Dim vbxs As Short
         Dim vbxp As Short
 
-        For vbxs = 0 To vrgCurUnitConfig.NumOfSections - 1
+        For vbxs = 0 To UBound(vrgCurSections)
             vrgCurSections(vbxs).InUse = 0
         Next
         For vbxs = 0 To vrgCurUnitConfig.NumOfSections - 1
             With vrgCurSections(vbxs)
-                ' This sets InUse back to 1 for the same indexes the loop above set to 0, so every
-                ' configured section is saved as in use.
+                ' This sets InUse back to 1 for the configured indexes the loop above set to 0, so
+                ' every configured section is saved as in use.
                 .InUse = 1
                 .InpCOUNT = vrgSections(vbxs).InpCOUNT
                 For vbxp = 0 To 31
