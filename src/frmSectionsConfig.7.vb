@@ -178,10 +178,9 @@ Partial Friend Class frmSectionsConfig
                 txtLOWLEVELCUTOFF(vllCntrl).Text() = fncgAddLeftOfDec(Trim(Str(.LOWLEVELCUTOFF)))
                 ' WRITETRENDS is one value of the unit, kept in section 0; only page 1 has its box in the array.
                 If vllCntrl = 0 Then txtWRITETRENDS(0).Text() = fncgAddLeftOfDec(Trim(Str(.WRITETRENDS)))
-                ' Length is the number of medium combo boxes, not the number of list entries. A
-                ' MEDIUM.TYP of that value or above falls back to the first entry, and lower
-                ' values go straight into SelectedIndex.
-                If .MEDIUM.TYP < cmbMediumTYPS.Length Then
+                ' A MEDIUM.TYP at or above the number of list entries falls back to the first
+                ' entry, and lower values go straight into SelectedIndex.
+                If .MEDIUM.TYP < cmbMediumTYPS(vllCntrl).Items.Count Then
                     cmbMediumTYPS(vllCntrl).SelectedIndex = .MEDIUM.TYP
                 Else
                     cmbMediumTYPS(vllCntrl).SelectedIndex = 0
