@@ -453,7 +453,9 @@ L0:
             ' box as it is at that moment.
             Using emptyImage As New Bitmap(imgPlot.Width, imgPlot.Height)
                 Using g = Drawing.Graphics.FromImage(emptyImage)
-                    g.DrawLine(New Pen(color), x0, y0, x1, y1)
+                    Using p As New Pen(color)
+                        g.DrawLine(p, x0, y0, x1, y1)
+                    End Using
                     imgPlot.Image = emptyImage.Clone
                 End Using
             End Using
@@ -463,8 +465,12 @@ L0:
             ' picture box.
             Using emptyImage As Bitmap = New Bitmap(imgPlot.Image)
                 Using g = Graphics.FromImage(emptyImage)
-                    g.DrawLine(New Pen(color), x0, y0, x1, y1)
+                    Using p As New Pen(color)
+                        g.DrawLine(p, x0, y0, x1, y1)
+                    End Using
+                    Dim previousImage As Image = imgPlot.Image
                     imgPlot.Image = emptyImage.Clone
+                    previousImage.Dispose()
                 End Using
             End Using
         End If
