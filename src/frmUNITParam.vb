@@ -74,6 +74,7 @@ Friend Class frmUNITParam
 	Private Sub frmUNITParam_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		' Keeps TextChanged from marking the dialog as edited while the stored text is loaded.
 		vrmInit = True
+		Call sublChangeUI()
 
         ' Panel 0 gets the form width less 500 twips and less panel 1's width; at 15 twips per
         ' pixel, a 400 px form and 96 px panel give 6000 - 500 - 1440 = 4060 twips, about 271 px.
