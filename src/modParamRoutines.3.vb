@@ -267,7 +267,7 @@ RNext1:
 
         If vrmInputIsOpen Then
             vrmErrInfo = ""
-            Do
+            Do While EOF(vrmFileNum) = False
                 ' CR or LF ends a line. A CRLF pair also yields an empty line, which
                 ' sublDisAssembleLine ignores.
                 vrlSChar.Value = InputString(vrmFileNum, 1)
@@ -277,7 +277,7 @@ RNext1:
                     Call sublDisAssembleLine(vrlLine)
                     vrlLine = ""
                 End If
-            Loop While EOF(vrmFileNum) = False
+            Loop
             ' Handles a last line that has no line end.
             Call sublDisAssembleLine(vrlLine)
         End If
@@ -310,11 +310,15 @@ ERRORHANDLER:
             Case 1
                 Resume Next
             Case 2
+                FileClose(vrmFileNum)
+                vrmInputIsOpen = False
                 Exit Function
             Case 3
                 End
         End Select
         On Error GoTo 0
+        FileClose(vrmFileNum)
+        vrmInputIsOpen = False
 
         fncgLoadParamFile = False
     End Function
