@@ -359,6 +359,7 @@ ERROR_sublFindPressParam:
 
             ' A line whose prefix matches no group is also reported as unknown.
             Case Else
+                vrlParamName = fnclGetParamName(vrlLine, False)
                 vrmErrOccur = True
                 vrmErrInfo = vrmErrInfo & fncgGetMes(127) & " " & vrlParamName & vbCrLf
 
@@ -435,7 +436,7 @@ ERROR_sublFindPegelParam:
                     ' points go to indices 2, 1 and 0, so the first listed point is stored at the
                     ' highest index.
                     If vrmCurGeometry <> vrlCountNum Then
-                        vrmCurGeometry = vrmCurGeometry + 1
+                        vrmCurGeometry = vrlCountNum
                         vrmGeoCount = vrmGeoCount - 1
 
                         vrgCurSections(vrgCurSection).ELEVATIONS(vrmGeoCount).InUse = 1
@@ -457,6 +458,7 @@ ERROR_sublFindPegelParam:
                 End If
 
             Case Else
+                vrlParamName = fnclGetParamName(vrlLine, False)
                 vrmErrOccur = True
                 vrmErrInfo = vrmErrInfo & fncgGetMes(129) & " " & vrlParamName & vbCrLf
 
