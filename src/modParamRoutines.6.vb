@@ -25,7 +25,7 @@ Partial Module modParamRoutines
                 ' An unknown entry only sets the flag and adds a line to vrmErrInfo, and reading
                 ' goes on with the next line.
                 vrmErrOccur = True
-                vrmErrInfo = vrmErrInfo & fncgGetMes(130) & " " & vrlParam & vbNewLine
+                vrmErrInfo = vrmErrInfo & fncgGetMes(130) & " " & vrlLine & vbNewLine
                 GoTo PROC_EXIT
         End Select
 
@@ -55,11 +55,10 @@ Partial Module modParamRoutines
                 'ATTENTIONPathInUse and PathCount must be incremented
                 If vrlValue = 0 Then
                     vrgCurSections(vrgCurSection).PATHS(vrmCurPath).PathInUse = 0
-                    ' An INP of zero releases this slot and steps the current index back, so
-                    ' PathCOUNT becomes the released index. For example, path index 2 with INP 0
-                    ' leaves vrmCurPath at 1 and PathCOUNT at 2.
-                    vrmCurPath = vrmCurPath - 1S
-                    vrgCurSections(vrgCurSection).PathCOUNT = vrmCurPath + 1S
+                    ' An INP of zero releases this slot and takes it out of PathCOUNT. The current
+                    ' index stays, so further lines for this path do not mark it in use again.
+                    ' For example, four paths in use and path index 1 with INP 0 leaves PathCOUNT at 3.
+                    vrgCurSections(vrgCurSection).PathCOUNT = vrgCurSections(vrgCurSection).PathCOUNT - 1S
                 Else
                     vrgCurSections(vrgCurSection).PATHS(vrmCurPath).PathInUse = 1
                 End If
@@ -170,7 +169,7 @@ PROC_ERR:
             Case "ANA_O"
             Case Else
                 vrmErrOccur = True
-                vrmErrInfo = vrmErrInfo & fncgGetMes(131) & " " & vrlParam & vbNewLine
+                vrmErrInfo = vrmErrInfo & fncgGetMes(131) & " " & vrlLine & vbNewLine
                 GoTo PROC_EXIT
         End Select
         ' vrmNoOut is shared with sublFindDOutParam, so the latest COUNT line of either kind
@@ -246,7 +245,7 @@ PROC_ERR:
             Case "DIG_O"
             Case Else
                 vrmErrOccur = True
-                vrmErrInfo = vrmErrInfo & fncgGetMes(132) & " " & vrlParam & vbNewLine
+                vrmErrInfo = vrmErrInfo & fncgGetMes(132) & " " & vrlLine & vbNewLine
                 GoTo PROC_EXIT
         End Select
 

@@ -106,6 +106,8 @@ Public Class ParamFileTests
             .FLOW_ELEV_COUNT = 3
             .FLOW_ELEVATIONS(0).H = 3 : .FLOW_ELEVATIONS(1).H = 2 : .FLOW_ELEVATIONS(2).H = 1
         End With
+        ' A section with no paths is written as one placeholder path with INP=0.
+        vrgCurSections(1).PathCOUNT = 0
         fncgWriteParamFile(vrlFile)
         vrgCurSections(0).WRITETRENDS = 0
         vrgCurSections(0).MANNINGS.FLOW_ELEVATIONS(0).H = 0
@@ -115,5 +117,7 @@ Public Class ParamFileTests
             Assert.Equal({3.0, 2.0, 1.0}, { .FLOW_ELEVATIONS(0).H, .FLOW_ELEVATIONS(1).H, .FLOW_ELEVATIONS(2).H})
         End With
         Assert.Equal(1.0, vrgCurSections(0).WRITETRENDS)
+        Assert.Equal(0S, vrgCurSections(1).PathCOUNT)
+        Assert.Equal(0S, vrgCurSections(1).PATHS(0).PathInUse)
     End Sub
 End Class
