@@ -210,6 +210,7 @@ Partial Module modParamRoutines
                     FileClose(vrmFileNum)
                     vrmInputIsOpen = False
                     fnclGetValidLine = ""
+                    vrlIsData = True
                 End If
             Loop While vrlIsData = False
         Else
