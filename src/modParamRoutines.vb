@@ -330,7 +330,7 @@ ErrorHandler:
         Select Case fncgDisplayError("modParamRoutines:fncgLoadComboOrListBox", vrlFileName, False, False, False, False)
             Case 0 : Resume
             Case 1 : Resume Next
-            Case 2 : Exit Function
+            Case 2 : FileClose(vrlInputCh) : Exit Function
             Case 3 : End
         End Select
         On Error GoTo 0
