@@ -638,6 +638,7 @@ Friend Class frmGeometry
 
         If lstElevations.Items.Count > 0 Then
             lstElevations.SelectedIndex = vrlCurItem
+            vrmLastClick = vrlCurItem
         Else
             ' With no points left, the text boxes are reset under the guard so this does not count
             ' as an edit.
@@ -742,9 +743,12 @@ Friend Class frmGeometry
         ' Typing into an empty list first creates a point at index 0, so the value has a slot to
         ' go to.
         If lstElevations.Items.Count = 0 Then
+            Dim vrlTyped As String = txtElevationLEVEL.Text
             cmdAddElevation_Click(cmdAddElevation, New System.EventArgs())
             lstElevations.SelectedIndex = 0
-
+            vrmElevInit = True
+            txtElevationLEVEL.Text = vrlTyped
+            txtElevationLEVEL.SelectionStart = Len(vrlTyped)
         End If
 
 
@@ -762,8 +766,12 @@ Friend Class frmGeometry
 
         ' Same as for the level box: an empty list gets a point at index 0 first.
         If lstElevations.Items.Count = 0 Then
+            Dim vrlTyped As String = txtElevationDISTANCE.Text
             cmdAddElevation_Click(cmdAddElevation, New System.EventArgs())
             lstElevations.SelectedIndex = 0
+            vrmElevInit = True
+            txtElevationDISTANCE.Text = vrlTyped
+            txtElevationDISTANCE.SelectionStart = Len(vrlTyped)
         End If
 
         fncgNumericInputHandle(txtElevationDISTANCE, 5, 0)

@@ -64,7 +64,7 @@ Public Class MainWindowJobsTests
     End Sub
 
     ' Clicks a picture as the mouse does: through the control's own OnClick.
-    Private Sub sublClick(ByVal vrlControl As Control)
+    Friend Shared Sub sublClick(ByVal vrlControl As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vrlControl, New Object() {EventArgs.Empty})
     End Sub
 

@@ -102,6 +102,7 @@ Public Class SectionDialogsTests
     Public Sub GeometryPointsAreAddedChangedRemovedDrawnAndSaved()
         Dim vrlGeo As frmGeometry = Nothing
         Dim vrlDrawn As Boolean
+        Dim vrlSeen As New System.Collections.Generic.List(Of String)
         Dim vrlPar As String = fnclRunSectionDialog(
             AddressOf sublOpenChannelProfile,
             Sub() fnclForm(Of frmSectionsConfig)()._cmdDefineElevations_0.PerformClick(),
@@ -117,9 +118,15 @@ Public Class SectionDialogsTests
                 vrlGeo.txtElevationLEVEL.Text = "4" : vrlGeo.txtElevationDISTANCE.Text = "6"
                 vrlGeo.cmdSaveElevation.PerformClick()
                 vrlGeo.lstElevations.SelectedIndex = 2
+                MainWindowJobsTests.sublClick(vrlGeo.lstElevations)
                 vrlGeo.cmdRemoveElevation.PerformClick()
-                vrlGeo.cmdShowGeometryForm.PerformClick()
+                ' An edit of the row now selected is saved, when asked, on a click of another row.
+                vrlGeo.txtElevationLEVEL.Text = "3" : vrlGeo.txtElevationDISTANCE.Text = "5.5"
+                vrlGeo.lstElevations.SelectedIndex = 0
+                MainWindowJobsTests.sublClick(vrlGeo.lstElevations)
             End Sub,
+            Sub() SectionsTests.AnswerOpenMsgBox("Yes", vrlSeen),
+            Sub() vrlGeo.cmdShowGeometryForm.PerformClick(),
             Sub()
                 vrlDrawn = fnclForm(Of frmShowGeometry)().imgPlot.Image IsNot Nothing
                 fnclForm(Of frmShowGeometry)().Close()
@@ -127,8 +134,9 @@ Public Class SectionDialogsTests
             Sub() vrlGeo.cmdOK.PerformClick())
         vrlGeo.Dispose()
         Assert.True(vrlDrawn)
+        Assert.Single(vrlSeen)
         Assert.Equal(2S, vrgSections(0).E_COUNT)
-        Assert.Contains("COUNT=2" & vbLf & "LEVEL_01=3" & vbLf & "DISTANCE_01=5" & vbLf & "LEVEL_02=4" & vbLf & "DISTANCE_02=6", vrlPar)
+        Assert.Contains("COUNT=2" & vbLf & "LEVEL_01=3" & vbLf & "DISTANCE_01=5.5" & vbLf & "LEVEL_02=4" & vbLf & "DISTANCE_02=6", vrlPar)
     End Sub
 
     <Fact>
