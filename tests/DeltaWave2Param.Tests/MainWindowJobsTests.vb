@@ -48,6 +48,14 @@ Public Class MainWindowJobsTests
             vrgCheckLimits = 1
             fncgLoadAppSettings()
             Assert.Equal(0S, vrgCheckLimits)
+            ' Cancel, with the change discarded, leaves the setting as it was.
+            vrlForm.Dispose()
+            vrlForm = New frmAppSettings
+            vrlForm.Show()
+            vrlForm.chkAppCheckLimits.CheckState = CheckState.Checked
+            SectionsTests.AnswerMsgBox("Yes", New List(Of String))
+            vrlForm.cmdCancel.PerformClick()
+            Assert.Equal(0S, vrgCheckLimits)
         Finally
             vrlForm.Dispose()
             File.WriteAllText(vrmGeneral, vrlSaved)
@@ -56,7 +64,7 @@ Public Class MainWindowJobsTests
     End Sub
 
     ' Clicks a picture as the mouse does: through the control's own OnClick.
-    Private Sub sublClick(ByVal vrlControl As Control)
+    Friend Shared Sub sublClick(ByVal vrlControl As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vrlControl, New Object() {EventArgs.Empty})
     End Sub
 
