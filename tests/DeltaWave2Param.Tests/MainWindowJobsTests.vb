@@ -111,13 +111,13 @@ Public Class MainWindowJobsTests
                                           End If
                                       Next
                                   End Sub
-        File.Move(vrlFile, vrlFile & ".issue6")
+        File.Move(vrlFile, vrlFile & ".hidden")
         Try
             vrlTimer.Start()
             Assert.False(fngLoadAvailPCBs())
         Finally
             vrlTimer.Dispose()
-            File.Move(vrlFile & ".issue6", vrlFile)
+            File.Move(vrlFile & ".hidden", vrlFile)
         End Try
         Assert.Contains("modMainMod:fngLoadAvailPCBs", vrlShown)
         Assert.Contains("AvailPCB.cfg", vrlShown)

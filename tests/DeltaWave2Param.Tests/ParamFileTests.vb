@@ -40,7 +40,7 @@ Public Class ParamFileTests
 
     <Fact>
     Public Sub OpenLoadsTheChosenFile()
-        Dim vrlFile = vrmDir & "issue3open.par"
+        Dim vrlFile = vrmDir & "opentest.par"
         File.WriteAllText(vrlFile, "[CONFIGURATION]" & vbCrLf & "UNITNAME=METER7" & vbCrLf & "[SECTION_01]" & vbCrLf & "TYP=3" & vbCrLf &
                           "[SECTION_02]" & vbCrLf & "TYP=1" & vbCrLf & "[HARDWARE]" & vbCrLf & "TYP=4")
         AnswerDialog(fncgGetMes(78), vrlFile)
@@ -50,14 +50,14 @@ Public Class ParamFileTests
         Assert.Equal(2, vrgCurUnitConfig.NumOfSections)
         Assert.Equal(3, vrgCurSections(0).TYP)
         Assert.Equal(4, vrgHardware.TYP)
-        Assert.EndsWith("issue3open.par", vrmForm.Text)
+        Assert.EndsWith("opentest.par", vrmForm.Text)
         ' The slots PATH and IO give the outputs a save writes.
         Assert.Equal(2, vrgNumOfAOUTsIO)
     End Sub
 
     <Fact>
     Public Sub OpenOfASecondFileAsksNothingAndLeavesTheFirst()
-        Dim vrlFirst = vrmDir & "issue10first.par", vrlSecond = vrmDir & "issue10second.par"
+        Dim vrlFirst = vrmDir & "firstopen.par", vrlSecond = vrmDir & "secondopen.par"
         File.WriteAllText(vrlFirst, "[CONFIGURATION]" & vbCrLf & "UNITNAME=FIRST" & vbCrLf & "[SECTION_01]" & vbCrLf & "BURNOUT=5" & vbCrLf & "[SECTION_02]" & vbCrLf & "BURNOUT=7")
         File.WriteAllText(vrlSecond, "[CONFIGURATION]" & vbCrLf & "UNITNAME=SECOND")
         Dim vrlText = File.ReadAllText(vrlFirst), vrlSeen As New List(Of String)
@@ -75,7 +75,7 @@ Public Class ParamFileTests
 
     <Fact>
     Public Sub SaveWritesTheCurrentFile()
-        vrgCurParamFile = vrmDir & "issue3save.par"
+        vrgCurParamFile = vrmDir & "savetest.par"
         vrgNewFile = False
         vrgCurUnitConfig.UnitName = "SAVED"
         vrmForm.mnuParamFileSave_Click(Nothing, EventArgs.Empty)
@@ -87,18 +87,18 @@ Public Class ParamFileTests
 
     <Fact>
     Public Sub SaveAsWritesUnderTheChosenNameWithPar()
-        AnswerDialog(fncgGetMes(80), vrmDir & "issue3saveas")
+        AnswerDialog(fncgGetMes(80), vrmDir & "saveastest")
         vrmForm.mnuParamFileSaveAs_Click(Nothing, EventArgs.Empty)
-        Dim vrlExists = File.Exists(vrmDir & "issue3saveas.par")
-        File.Delete(vrmDir & "issue3saveas.par")
+        Dim vrlExists = File.Exists(vrmDir & "saveastest.par")
+        File.Delete(vrmDir & "saveastest.par")
         Assert.True(vrlExists)
-        Assert.Equal(vrmDir & "issue3saveas.par", vrgCurParamFile)
+        Assert.Equal(vrmDir & "saveastest.par", vrgCurParamFile)
         Assert.Contains(vrgCurParamFile, File.ReadAllText(vrmGeneral))
     End Sub
 
     <Fact>
     Public Sub SavedFileReadsBackTheSame()
-        Dim vrlFile = vrmDir & "issue3round.par"
+        Dim vrlFile = vrmDir & "roundtrip.par"
         vrgCurUnitConfig.NumOfSections = 2
         vrgCurSections(0).WRITETRENDS = 1
         With vrgCurSections(0).MANNINGS

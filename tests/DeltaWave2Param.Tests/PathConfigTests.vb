@@ -64,7 +64,7 @@ Public Class PathConfigTests
         ' Saved as the section dialog commits it: an unset signal must not stop the writer.
         vrgCurSections(0) = vrgSections(0)
         vrgCurUnitConfig.NumOfSections = 1
-        Dim vrlFile As String = Path.Combine(Path.GetTempPath(), "issue4-path.par")
+        Dim vrlFile As String = Path.Combine(Path.GetTempPath(), "expertpath.par")
         fncgWriteParamFile(vrlFile)
         Assert.Contains("PATH_02_FREQUENCY=1234", File.ReadAllText(vrlFile))
         File.Delete(vrlFile)

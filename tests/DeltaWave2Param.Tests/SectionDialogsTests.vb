@@ -50,7 +50,7 @@ Public Class SectionDialogsTests
     Private Function fnclRunSectionDialog(ByVal vrlSetup As Action, ByVal ParamArray vrlSteps() As Action) As String
         Dim vrlGeneral As String = Path.Combine(vrmDir, "sys", "General.cfg")
         Dim vrlGeneralText As Byte() = File.ReadAllBytes(vrlGeneral)
-        Dim vrlPar As String = Path.Combine(vrmDir, "issue5b.par")
+        Dim vrlPar As String = Path.Combine(vrmDir, "sectiondialogs.par")
         Dim vrlMain As frmSystemConfig = Nothing
         Dim vrlSection As frmSectionsConfig = Nothing
         Try

@@ -15,7 +15,7 @@ Public Class SectionsTests
         Dim vrlForms As Object = GetType(modMainMod).Assembly.GetType("DeltaWave2Param.My.MyProject").GetProperty("Forms", vrlFlags).GetValue(Nothing)
         Return CType(vrlForms.GetType().GetProperty(GetType(T).Name, vrlFlags).GetValue(vrlForms), T)
     End Function
-    Private Shared ReadOnly vrmParFile As String = Path.Combine(Path.GetTempPath(), "issue5-test.par")
+    Private Shared ReadOnly vrmParFile As String = Path.Combine(Path.GetTempPath(), "sections.par")
 
     ' Starts the program as Sub Main does, with the main window shown, and points Save at a temp file.
     Private Shared Sub StartProgram()

@@ -3,7 +3,7 @@ Public Class StatisticsTests
 
     <Fact>
     Public Sub TrendFileLinesAndFieldsGoToDebugOutput()
-        Dim vrlTrend As String = Path.Combine(Path.GetTempPath(), "issue7-test.trend")
+        Dim vrlTrend As String = Path.Combine(Path.GetTempPath(), "statistics.trend")
         File.WriteAllText(vrlTrend, "t1;4.5;" & vbCrLf & "2024-03-01 08:00;12.50;1480;A1")
         Dim vrlOutput As New StringWriter
         Dim vrlListener As New TextWriterTraceListener(vrlOutput)
@@ -20,7 +20,7 @@ Public Class StatisticsTests
 
     <Fact>
     Public Sub WaveFileGivesItsFramesInSamplesCsv()
-        Dim vrlWave As String = Path.Combine(Path.GetTempPath(), "issue7-test.wav")
+        Dim vrlWave As String = Path.Combine(Path.GetTempPath(), "statistics.wav")
         Dim vrlFrames As Short(,) = {{1, -2}, {300, -400}, {32767, -32768}}
         Using vrlWriter As New BinaryWriter(File.Create(vrlWave))
             vrlWriter.Write("RIFF".ToCharArray()) : vrlWriter.Write(36 + 12)
