@@ -274,7 +274,7 @@ Friend Class frmSystemConfig
 		End Select
 
 		If cmbSlots(vrlCurIndex).SelectedIndex = 0 Then
-			lblSlots(vrlCurIndex).BackColor = ColorTranslator.FromOle(CInt(vrgAvailPCBs(cmbSlots(vrlCurIndex).SelectedIndex).ModuleC192olor))
+			lblSlots(vrlCurIndex).BackColor = ColorTranslator.FromOle(CInt(vrgAvailPCBs(cmbSlots(vrlCurIndex).SelectedIndex).ModuleColor))
 			lblSlots(vrlCurIndex).Text = Microsoft.VisualBasic.Compatibility.VB6.Support.GetItemString(cmbSlots(vrlCurIndex), cmbSlots(vrlCurIndex).SelectedIndex)
 			lblChannelUse(vrlCurIndex).Text = ""
 			lblAoutInuse(vrlCurIndex).Text = ""
@@ -285,7 +285,7 @@ Friend Class frmSystemConfig
 
 		Else
 
-			lblSlots(vrlCurIndex).BackColor = ColorTranslator.FromOle(CInt(vrgAvailPCBs(cmbSlots(vrlCurIndex).SelectedIndex).ModuleC192olor))
+			lblSlots(vrlCurIndex).BackColor = ColorTranslator.FromOle(CInt(vrgAvailPCBs(cmbSlots(vrlCurIndex).SelectedIndex).ModuleColor))
 			lblSlots(vrlCurIndex).Text = Microsoft.VisualBasic.Compatibility.VB6.Support.GetItemString(cmbSlots(vrlCurIndex), cmbSlots(vrlCurIndex).SelectedIndex)
 
 

@@ -260,7 +260,7 @@ Module modGlobalDeclare
     Structure typAvailablePCBs
         Dim ModuleName As String
         Dim LangName() As String
-        Dim ModuleC192olor As Double
+        Dim ModuleColor As Double
         Public Sub Initialize()
             ' This gives three entries, indexes 0 to 2.
             ReDim LangName(2)

@@ -28,7 +28,7 @@ Module modMainMod
             vrgAvailPCBs(intPCB).ModuleName = LineInput(inti)
             vrgAvailPCBs(intPCB).LangName(0) = LineInput(inti)
             vrgAvailPCBs(intPCB).LangName(1) = LineInput(inti)
-            Input(inti, vrgAvailPCBs(intPCB).ModuleC192olor)
+            Input(inti, vrgAvailPCBs(intPCB).ModuleColor)
             intPCB = intPCB + 1
         Loop
         FileClose(inti)
