@@ -81,21 +81,21 @@ Partial Friend Class frmDOutConfig
 	
 	Private Sub sublSaveValues()
 		
-		Dim intCurAIN As Short
+		Dim intCurDOut As Short
 		
 		With vrgSections(vrgCurSection)
-			For intCurAIN = 0 To 15
-				With .DOUTPUTS(intCurAIN)
-					.DOutInUse = vrgDOUTPUTS(intCurAIN).DOutInUse
-					.DOutINV = vrgDOUTPUTS(intCurAIN).DOutINV
-					.DOutMAX = vrgDOUTPUTS(intCurAIN).DOutMAX
-					.DOutMIN = vrgDOUTPUTS(intCurAIN).DOutMIN
-					.DOutNum = vrgDOUTPUTS(intCurAIN).DOutNum
-					.DOutTOT = vrgDOUTPUTS(intCurAIN).DOutTOT
-					.DOutPulseLen = vrgDOUTPUTS(intCurAIN).DOutPulseLen
-					.DOutTYP = vrgDOUTPUTS(intCurAIN).DOutTYP
-					.DOutMINFREQ = vrgDOUTPUTS(intCurAIN).DOutMINFREQ
-					.DOutMAXFREQ = vrgDOUTPUTS(intCurAIN).DOutMAXFREQ
+			For intCurDOut = 0 To 15
+				With .DOUTPUTS(intCurDOut)
+					.DOutInUse = vrgDOUTPUTS(intCurDOut).DOutInUse
+					.DOutINV = vrgDOUTPUTS(intCurDOut).DOutINV
+					.DOutMAX = vrgDOUTPUTS(intCurDOut).DOutMAX
+					.DOutMIN = vrgDOUTPUTS(intCurDOut).DOutMIN
+					.DOutNum = vrgDOUTPUTS(intCurDOut).DOutNum
+					.DOutTOT = vrgDOUTPUTS(intCurDOut).DOutTOT
+					.DOutPulseLen = vrgDOUTPUTS(intCurDOut).DOutPulseLen
+					.DOutTYP = vrgDOUTPUTS(intCurDOut).DOutTYP
+					.DOutMINFREQ = vrgDOUTPUTS(intCurDOut).DOutMINFREQ
+					.DOutMAXFREQ = vrgDOUTPUTS(intCurDOut).DOutMAXFREQ
 				End With
 			Next
 		End With
@@ -108,12 +108,12 @@ Partial Friend Class frmDOutConfig
 	Private Sub sublInitUI()
 		
 		Dim intCounter As Short
-		Dim intStr As Boolean
+		Dim blnLoaded As Boolean
 		
 		' While vrmInit is True, change handlers ignore events from filling the controls.
 		vrmInit = True
 		For intCounter = 0 To 15
-			intStr = fncgLoadComboOrListBox(cmbDOutType(intCounter), fncgCheckBackSlash(My.Application.Info.DirectoryPath) & fncgCheckBackSlash("sys") & vrgCurLang & "douttype.cfg", 0, True)
+			blnLoaded = fncgLoadComboOrListBox(cmbDOutType(intCounter), fncgCheckBackSlash(My.Application.Info.DirectoryPath) & fncgCheckBackSlash("sys") & vrgCurLang & "douttype.cfg", 0, True)
 			cmbDOutPulseLength(intCounter).Items.Clear()
 			cmbDOutPulseLength(intCounter).Items.AddRange(pulseLenValues)
 		Next
@@ -124,13 +124,13 @@ Partial Friend Class frmDOutConfig
 		
 		Dim intCounter As Short
 		Dim comCounter As Short
-		Dim intCurAIN As Short = 0
+		Dim intCurDOut As Short = 0
 		
 		vrmInit = True
 		Dim intObjectStart As Short
 		Dim intObjectTop As Short
-		Dim strAINName As String
-		Dim strAINTotal As String
+		Dim strDOutName As String
+		Dim strDOutFullName As String
 		Dim arrDOutsOK() As Short
 		
 		
@@ -140,8 +140,8 @@ Partial Friend Class frmDOutConfig
 				intObjectTop = 120
 		End Select
 		
-		strAINName = ""
-		strAINTotal = ""
+		strDOutName = ""
+		strDOutFullName = ""
 		
 		ReDim arrDOutsOK(16)
 		
@@ -162,23 +162,23 @@ Partial Friend Class frmDOutConfig
 					' A DOutNum other than 1 to 3 keeps the names from the previous used output,
 					' or empty strings for the first one.
 					If .DOutNum = 1 Then
-						strAINName = "Relais"
-						strAINTotal = "Relais"
+						strDOutName = "Relais"
+						strDOutFullName = "Relais"
 					ElseIf .DOutNum = 2 Then
-						strAINName = "DO1"
-						strAINTotal = "Digital Output 1"
+						strDOutName = "DO1"
+						strDOutFullName = "Digital Output 1"
 					ElseIf .DOutNum = 3 Then
-						strAINName = "DO2"
-						strAINTotal = "Digital Output 2"
+						strDOutName = "DO2"
+						strDOutFullName = "Digital Output 2"
 					End If
 					
 					
-					tabSwitchDOuts.TabPages(tabSwitchDOuts.TabPages.Count - 1).Text = strAINName
+					tabSwitchDOuts.TabPages(tabSwitchDOuts.TabPages.Count - 1).Text = strDOutName
 					
 					' With DOutCOUNT 1 to 8 the frame sits at 700 - 350 = 350 twips, converted to
 					' pixels; any other count leaves intObjectStart at 0, so Top is 700 twips.
 					fraDOutSettings(intCounter).Top = CInt(VB6.TwipsToPixelsY(700 - intObjectStart))
-					fraDOutSettings(intCounter).Text = strAINTotal
+					fraDOutSettings(intCounter).Text = strDOutFullName
 					
 					
 					'set type
