@@ -124,21 +124,21 @@ Partial Module modParamRoutines
 
 	Private Function fnclWriteLevel(ByRef vrlSectionNum As Short) As Boolean
 		Dim vrlNumString As String
-		Dim vrlStringNum, vrlInputNum, vrlLEVELnUM As Short
+		Dim vrlStringNum, vrlInputNum, vrlLevelNum As Short
 
 		vrlNumString = fnclMakeNumString((vrlSectionNum + 1), 2)
 		fnclPrintParamLine(fnclMakeHeader("PEGEL_" & vrlNumString))
-		vrlLEVELnUM = 0
+		vrlLevelNum = 0
 		For vrlInputNum = 0 To vrgCurSections(vrlSectionNum).InpCOUNT - 1
 			With vrgCurSections(vrlSectionNum).INPUTS(vrlInputNum)
 				' Only in-use level inputs are counted here. If at least one is found, the loop
 				' below writes every type 1 input, whether it is in use or not.
 				If .InpTYP = 1 And .InpInUse = 1 Then
-					vrlLEVELnUM = vrlLEVELnUM + 1
+					vrlLevelNum = vrlLevelNum + 1
 				End If
 			End With
 		Next vrlInputNum
-		If vrlLEVELnUM = 0 Then
+		If vrlLevelNum = 0 Then
       fnclAddAndPrint("CONSTANT", Str(0))
 			fnclAddAndPrint("CONSTANT_VALUE", Str(0))
 			vrlNumString = fnclMakeNumString(1, 2)
@@ -151,12 +151,12 @@ Partial Module modParamRoutines
       ' once, before the input entries.
       fnclAddAndPrint("CONSTANT", Str(vrgCurSections(vrlSectionNum).LevelConst))
 			fnclAddAndPrint("CONSTANT_VALUE", Str(vrgCurSections(vrlSectionNum).LevelConstValue))
-			vrlLEVELnUM = 0
+			vrlLevelNum = 0
 			For vrlInputNum = 0 To vrgCurSections(vrlSectionNum).InpCOUNT - 1
 				With vrgCurSections(vrlSectionNum).INPUTS(vrlInputNum)
 					If .InpTYP = 1 Then
-						vrlLEVELnUM = vrlLEVELnUM + 1
-						vrlNumString = fnclMakeNumString(vrlLEVELnUM, 2)
+						vrlLevelNum = vrlLevelNum + 1
+						vrlNumString = fnclMakeNumString(vrlLevelNum, 2)
 						fnclAddAndPrint("PEGEL_INP", Str(.INPNum))
 						fnclAddAndPrint("PEGEL_MIN", Str(.InpMIN))
 						fnclAddAndPrint("PEGEL_MAX", Str(.InpMAX))
