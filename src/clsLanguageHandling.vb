@@ -406,11 +406,7 @@ Friend Class clsLanguageHandling
             ' A Kill error, such as a missing file, is ignored.
             On Error Resume Next
 
-            If vrmFilesLocation = "" Then
-                Kill(My.Application.Info.DirectoryPath & "\" & cnmOrigFileName & vrmCurProject & cnmUIFileExt)
-            Else
-                Kill(vrmFilesLocation & "\" & cnmOrigFileName & vrmCurProject & cnmUIFileExt)
-            End If
+            Kill(fnclFilesFolder() & "\" & cnmOrigFileName & vrmCurProject & cnmUIFileExt)
 
             On Error GoTo 0
         End If
@@ -496,11 +492,7 @@ Friend Class clsLanguageHandling
             OrigCloseMsgAccess()
             On Error Resume Next
 
-            If vrmFilesLocation = "" Then
-                Kill(My.Application.Info.DirectoryPath & "\" & cnmOrigFileName & vrmCurProject & cnmMsgFileExt)
-            Else
-                Kill(vrmFilesLocation & "\" & cnmOrigFileName & vrmCurProject & cnmMsgFileExt)
-            End If
+            Kill(fnclFilesFolder() & "\" & cnmOrigFileName & vrmCurProject & cnmMsgFileExt)
 
             On Error GoTo 0
         End If
