@@ -214,6 +214,7 @@ Partial Friend Class frmInputIOConfig
 	''' </summary>
 	Private Sub cmbInputType_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbInputType.SelectedIndexChanged
 		Dim index, i As Short
+		Dim vrlInit As Boolean
 
 		index = cmbInputType.GetIndex(eventSender)
 
@@ -280,12 +281,14 @@ Partial Friend Class frmInputIOConfig
 
 				lblCTEMP_XX_KONST(index).Text = fncgGetMes(152)
 				' A newly chosen level input takes the shared constant. vrmInit keeps the check
-				' box handler from prompting.
+				' box handler from prompting, and goes back to its value before, so a fill by
+				' sublUpDateObjects stays guarded.
 				If vrgSections(vrgCurSection).LevelConst = 1 Then
+					vrlInit = vrmInit
 					vrmInit = True
 					chkConstantValue(index).CheckState = 1
                     txtTEMP_XX_KONST(index).Text = Trim(Str(vrgSections(vrgCurSection).LevelConstValue))
-					vrmInit = False
+					vrmInit = vrlInit
 				End If
 
 				chkConstantValue(index).Enabled = True
