@@ -115,6 +115,7 @@ Friend Class frmSpeedSensorConfig
     Private Sub chkFAIL_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkFAIL.CheckStateChanged
         ' This writes to vrgINPUTS(vrgSpeedIndex), so vrgSpeedIndex must point at the speed-sensor
         ' entry; the same holds for every TextChanged handler below.
+        If vrmInit = True Then Exit Sub
         vrgINPUTS(vrgSpeedIndex).InpFail = chkFAIL.CheckState
         vrmChanged = True
 	End Sub
@@ -283,6 +284,9 @@ Friend Class frmSpeedSensorConfig
         Call sublMoveVarToLocal()
         Call sublUpDateObjects()
         Call sublChangeUI()
+        ' The designer's texts raise TextChanged before vrmInit is ever set, so the flag is
+        ' cleared last and a dialog closed without edits does not ask.
+        vrmChanged = False
     End Sub
 
 End Class
