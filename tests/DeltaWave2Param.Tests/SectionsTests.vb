@@ -72,6 +72,14 @@ Public Class SectionsTests
         Next
     End Sub
 
+    ' Answers every message box with Yes until the returned timer is stopped, and notes each one.
+    Private Shared Function AnswerAllMsgBoxes(ByVal vrlSeen As List(Of String)) As System.Windows.Forms.Timer
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub() AnswerOpenMsgBox("Yes", vrlSeen)
+        t.Start()
+        Return t
+    End Function
+
     Private Shared Function ParText() As String
         Return File.ReadAllText(vrmParFile).Replace(" ", "")
     End Function
@@ -138,6 +146,7 @@ Public Class SectionsTests
 
     <Fact>
     Public Sub InputDialog_TypeAndValuesReachSection_SpeedSensorToo()
+        Dim vrlSeen As New List(Of String)
         InSections(Sub()
                        With Frm(Of frmSectionsConfig)()
                            .chkINP_1(0).CheckState = CheckState.Checked
@@ -154,6 +163,12 @@ Public Class SectionsTests
                                                    Frm(Of frmSpeedSensorConfig)().cmdOK.PerformClick()
                                                End Sub)
                                          ._cmdSpeedSensorConf_1.PerformClick()
+                                         ' Opened anew and closed unedited, it asks nothing.
+                                         Frm(Of frmSpeedSensorConfig)().Dispose()
+                                         Dim vrlAnswer = AnswerAllMsgBoxes(vrlSeen)
+                                         Later(Sub() Frm(Of frmSpeedSensorConfig)().cmdCancel.PerformClick())
+                                         ._cmdSpeedSensorConf_1.PerformClick()
+                                         vrlAnswer.Stop()
                                          .cmdOK.PerformClick()
                                      End With
                                  End Sub)
@@ -167,8 +182,31 @@ Public Class SectionsTests
             Assert.Equal(4, CInt(.INPUTS(1).InpTYP))
             Assert.Equal(3.0, CDbl(.INPUTS(1).InpMIN))
         End With
+        Assert.Empty(vrlSeen)
         Dim vrlText As String = ParText()
         Assert.Matches("\[SPEED_01\]\s+ENABLED=1\s+INP=2\s+MIN=3", vrlText)
+    End Sub
+
+    <Fact>
+    Public Sub InputDialog_OpenedOnASharedLevelConstantIsUnchanged()
+        Dim vrlSeen As New List(Of String)
+        StartProgram()
+        With vrgCurSections(0)
+            .LevelConst = 1 : .LevelConstValue = 0.125 : .InpCOUNT = 1
+            .INPUTS(0).InpInUse = 1 : .INPUTS(0).INPNum = 1 : .INPUTS(0).InpTYP = 1 : .INPUTS(0).InpKONSTUse = 1 : .INPUTS(0).InpKONST = 0.125
+        End With
+        Dim vrlAnswer = AnswerAllMsgBoxes(vrlSeen)
+        Later(Sub()
+                  With Frm(Of frmSectionsConfig)()
+                      Later(Sub() Frm(Of frmInputIOConfig)().cmdCancel.PerformClick())
+                      .cmdShowInpParam(0).PerformClick()
+                      .cmdOK.PerformClick()
+                  End With
+              End Sub)
+        Frm(Of frmSystemConfig)().cmdShowSection.PerformClick()
+        vrlAnswer.Stop()
+        Assert.Empty(vrlSeen)
+        Assert.Equal(0.125, vrgCurSections(0).LevelConstValue)
     End Sub
 
     <Fact>
