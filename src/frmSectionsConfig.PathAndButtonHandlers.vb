@@ -492,11 +492,11 @@ Partial Friend Class frmSectionsConfig
 
 	Private Sub cmbMediumTYP_Click(ByVal Index As Integer)
 		If vrmInit = False Then
-			vrgSections(Index).MEDIUM.TYP = cmbMediumTYP1.SelectedIndex()
+			vrgSections(Index).MEDIUM.TYP = cmbMediumTYPS(Index).SelectedIndex()
 
 			' Every change of medium overwrites both text boxes with the defaults, discarding any
 			' value typed before.
-			If cmbMediumTYP1.SelectedIndex = 0 Then
+			If cmbMediumTYPS(Index).SelectedIndex = 0 Then
 				'water
 				txtMediumVSL(Index).Text = 1480
 				txtMediumVISC(Index).Text = 1
@@ -510,7 +510,7 @@ Partial Friend Class frmSectionsConfig
 	End Sub
 
 	Private Sub cmbSectionMETHODE_Click(ByRef Index As Short)
-		Select Case 0
+		Select Case cmbCalModels(Index).SelectedIndex
 			Case 0
 				'min 3 coordinates are needed
 				txtMIDSECTION_KR(Index).Enabled = False
@@ -551,7 +551,7 @@ Partial Friend Class frmSectionsConfig
 	End Sub
 
 	Private Sub cmbSectionTYP_Click(ByRef Index As Short)
-		Select Case 0
+		Select Case cmbDrainTYPS(Index).SelectedIndex
 			Case 0, 1
 				txtPIPE_SWITCH_OFF(Index).Enabled = False
 				chkPATHSUBSTITUTION(Index).Enabled = False
