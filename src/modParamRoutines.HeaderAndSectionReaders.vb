@@ -44,6 +44,8 @@ Partial Module modParamRoutines
                 vrmCurGeometry = -1
                 vrmCurAOut = -1
                 vrmCurDOut = -1
+                vrmCurAOutNum = -1
+                vrmCurDOutNum = -1
             Case "[MEDI"
                 vrmCurHeadType = 11
             Case "[MANN"

@@ -178,12 +178,13 @@ PROC_ERR:
         vrlParam = fnclGetParamRightPart(vrlLine)
         vrlValue = fnclGetParamValue(vrlLine)
         vrlValue2 = CShort(fnclGetCountNum(vrlLine) - 1)
-        If Not vrmCurAOut = vrlValue2 Then
-            ' The index moves on by exactly one whenever the line's index differs from the current
-            ' one; it does not jump to the line's index. Output lines must therefore arrive
-            ' grouped per output and in ascending order. A line for output 5 right after output 2
-            ' still fills slot 3.
-            vrmCurAOut = vrmCurAOut + 1S
+        If Not vrmCurAOutNum = vrlValue2 Then
+            ' The slot moves on by exactly one whenever the line's number differs from the one
+            ' before; it does not jump to the line's number. Output lines must therefore arrive
+            ' grouped per output. A line for output 5 right after output 2 still fills the next
+            ' slot, and a slot released by OUT=0 is taken again.
+            vrmCurAOutNum = vrlValue2
+            If vrmCurAOut < 0 OrElse vrgCurSections(vrgCurSection).AOUTPUTS(vrmCurAOut).AOutInUse = 1 Then vrmCurAOut = vrmCurAOut + 1S
             vrgCurSections(vrgCurSection).AOUTPUTS(vrmCurAOut).AOutInUse = 1
             vrgCurSections(vrgCurSection).AOutCOUNT = vrmCurAOut + 1S
         End If
@@ -192,8 +193,7 @@ PROC_ERR:
                 vrgCurSections(vrgCurSection).AOUTPUTS(vrmCurAOut).AOutNum = CShort(vrlValue)
                 If vrlValue = 0 Then
                     vrgCurSections(vrgCurSection).AOUTPUTS(vrmCurAOut).AOutInUse = 0
-                    vrmCurAOut = vrmCurAOut - 1S
-                    vrgCurSections(vrgCurSection).AOutCOUNT = vrmCurAOut + 1S
+                    vrgCurSections(vrgCurSection).AOutCOUNT = vrmCurAOut
                 Else
                     vrgCurSections(vrgCurSection).AOUTPUTS(vrmCurAOut).AOutInUse = 1
                 End If
@@ -253,8 +253,9 @@ PROC_ERR:
         vrlParam = fnclGetParamRightPart(vrlLine)
         vrlValue = fnclGetParamValue(vrlLine)
         vrlValue2 = CShort(fnclGetCountNum(vrlLine) - 1)
-        If Not vrmCurDOut = vrlValue2 Then
-            vrmCurDOut = vrmCurDOut + 1S
+        If Not vrmCurDOutNum = vrlValue2 Then
+            vrmCurDOutNum = vrlValue2
+            If vrmCurDOut < 0 OrElse vrgCurSections(vrgCurSection).DOUTPUTS(vrmCurDOut).DOutInUse = 1 Then vrmCurDOut = vrmCurDOut + 1S
             vrgCurSections(vrgCurSection).DOUTPUTS(vrmCurDOut).DOutInUse = 1
             vrgCurSections(vrgCurSection).DOutCOUNT = vrmCurDOut + 1S
         End If
@@ -263,8 +264,7 @@ PROC_ERR:
                 vrgCurSections(vrgCurSection).DOUTPUTS(vrmCurDOut).DOutNum = CShort(vrlValue)
                 If vrlValue = 0 Then
                     vrgCurSections(vrgCurSection).DOUTPUTS(vrmCurDOut).DOutInUse = 0
-                    vrmCurDOut = vrmCurDOut - 1S
-                    vrgCurSections(vrgCurSection).DOutCOUNT = vrmCurDOut + 1S
+                    vrgCurSections(vrgCurSection).DOutCOUNT = vrmCurDOut
                 Else
                     vrgCurSections(vrgCurSection).DOUTPUTS(vrmCurDOut).DOutInUse = 1
                     vrgCurSections(vrgCurSection).DOutCOUNT = vrmCurDOut + 1S

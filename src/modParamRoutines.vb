@@ -16,6 +16,7 @@ Partial Module modParamRoutines
 
     Private vrmCurAOut As Short             'Current OUTPUT channel
     Private vrmCurDOut As Short             'Current OUTPUT channel
+    Private vrmCurAOutNum, vrmCurDOutNum As Short 'Number of the OUTPUT lines being read
 
     Private vrmOldCount As Short            'Old Counter of Strings in the File
     Private vrmNoInp As Short

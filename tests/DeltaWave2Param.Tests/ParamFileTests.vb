@@ -108,6 +108,10 @@ Public Class ParamFileTests
         End With
         ' A section with no paths is written as one placeholder path with INP=0.
         vrgCurSections(1).PathCOUNT = 0
+        ' Only the second output of each kind is set up, so the first is written with OUT=0.
+        vrgNumOfAOUTsIO = 2 : vrgNumOfDOUTsIO = 2
+        vrgCurSections(0).AOutCOUNT = 1 : vrgCurSections(0).AOUTPUTS(0).AOutNum = 2 : vrgCurSections(0).AOUTPUTS(0).AOutTYP = 3
+        vrgCurSections(0).DOutCOUNT = 1 : vrgCurSections(0).DOUTPUTS(0).DOutNum = 2 : vrgCurSections(0).DOUTPUTS(0).DOutTYP = 4
         fncgWriteParamFile(vrlFile)
         vrgCurSections(0).WRITETRENDS = 0
         vrgCurSections(0).MANNINGS.FLOW_ELEVATIONS(0).H = 0
@@ -119,5 +123,9 @@ Public Class ParamFileTests
         Assert.Equal(1.0, vrgCurSections(0).WRITETRENDS)
         Assert.Equal(0S, vrgCurSections(1).PathCOUNT)
         Assert.Equal(0S, vrgCurSections(1).PATHS(0).PathInUse)
+        With vrgCurSections(0)
+            Assert.Equal({1, 2, 3}, {CInt(.AOutCOUNT), CInt(.AOUTPUTS(0).AOutNum), CInt(.AOUTPUTS(0).AOutTYP)})
+            Assert.Equal({1, 2, 4}, {CInt(.DOutCOUNT), CInt(.DOUTPUTS(0).DOutNum), CInt(.DOUTPUTS(0).DOutTYP)})
+        End With
     End Sub
 End Class
